@@ -1,0 +1,34 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region "Info"
+
+    ''' <summary>
+    ''' This runs on every Timer1 tick and whenever TabPage1's text changes, so all seven boxes are
+    ''' rewritten each time, not only the ones whose values moved.
+    ''' </summary>
+    Private Sub TabPage1_(sender As System.Object, e As System.EventArgs) Handles TabPage1.TextChanged, Timer1.Tick
+        ' Dividing by 1048576 with / gives a Double, and "##0" rounds it to whole megabytes with
+        ' no group separator, so 8589934592 bytes shows as 8192 MB and anything under half a
+        ' megabyte as 0 MB. The parse back uses the same current culture as the format, so the
+        ' digits survive the round trip.
+        TextBox101.Text = Double.Parse((My.Computer.Info.TotalPhysicalMemory / (1024 * 1024)).ToString("##0")) & " MB"
+        ' Free memory moves between ticks, so this figure is only current as of the last tick.
+        TextBox102.Text = Double.Parse((My.Computer.Info.AvailablePhysicalMemory / (1024 * 1024)).ToString("##0")) & " MB"
+        ' Virtual memory here is this process's address space, so it can read very differently
+        ' from physical memory depending on whether the process runs as 32 or 64 bit.
+        TextBox103.Text = Double.Parse((My.Computer.Info.TotalVirtualMemory / (1024 * 1024)).ToString("##0")) & " MB"
+        TextBox104.Text = Double.Parse((My.Computer.Info.AvailableVirtualMemory / (1024 * 1024)).ToString("##0")) & " MB"
+        TextBox105.Text = My.Computer.Name
+        TextBox106.Text = My.Computer.Screen.DeviceName
+        ' Bounds covers the whole primary screen including the taskbar, so a 1920 by 1080 display
+        ' at 32 bits per pixel reads 1920 x 1080 @ 32bit.
+        TextBox107.Text = My.Computer.Screen.Bounds.Width & " x " & My.Computer.Screen.Bounds.Height & " @ " & My.Computer.Screen.BitsPerPixel & "bit"
+        ' Refresh repaints at once instead of waiting for the next paint message, so the new text
+        ' shows before the handler returns.
+        Me.Refresh()
+        TabPage1.Refresh()
+    End Sub
+#End Region
+
+End Class
