@@ -71,49 +71,49 @@ Partial Public Class Form1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "WTD_EXECMODEL", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
-        ' From here on the switches use RegistryValueKind.String. The integer is stored as the
-        ' text "1" or "0" (REG_SZ), not as a DWORD. Changing the kind changes how the stored value
+        ' From here on the switches use RegistryValueKind.String. The value is passed and stored as
+        ' the text "1" or "0" (REG_SZ), not as a DWORD. Changing the kind changes how the stored value
         ' is typed.
         If TextBox305.Text = 1 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ExportWBuffer", 1, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ExportWBuffer", "1", Microsoft.Win32.RegistryValueKind.String)
         ElseIf TextBox305.Text = 0 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ExportWBuffer", 0, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ExportWBuffer", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If TextBox306.Text = 1 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastColorClear", 1, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastColorClear", "1", Microsoft.Win32.RegistryValueKind.String)
         ElseIf TextBox306.Text = 0 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastColorClear", 0, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastColorClear", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If TextBox307.Text = 1 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastColorClearPrimary", 1, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastColorClearPrimary", "1", Microsoft.Win32.RegistryValueKind.String)
         ElseIf TextBox307.Text = 0 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastColorClearPrimary", 0, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastColorClearPrimary", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If TextBox308.Text = 1 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ColorCompression", 1, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ColorCompression", "1", Microsoft.Win32.RegistryValueKind.String)
         ElseIf TextBox308.Text = 0 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ColorCompression", 0, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ColorCompression", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If TextBox309.Text = 1 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ColorFill", 1, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ColorFill", "1", Microsoft.Win32.RegistryValueKind.String)
         ElseIf TextBox309.Text = 0 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ColorFill", 0, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ColorFill", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If TextBox3010.Text = 1 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceCompressedStencil", 1, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceCompressedStencil", "1", Microsoft.Win32.RegistryValueKind.String)
         ElseIf TextBox3010.Text = 0 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceCompressedStencil", 0, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceCompressedStencil", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 
         If TextBox3011.Text = 1 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastZClearEnabled", 1, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastZClearEnabled", "1", Microsoft.Win32.RegistryValueKind.String)
         ElseIf TextBox3011.Text = 0 Then
-            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastZClearEnabled", 0, Microsoft.Win32.RegistryValueKind.String)
+            My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastZClearEnabled", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 
         ' This only repaints the tab. The boxes keep what was typed and are not reloaded from the

@@ -224,9 +224,9 @@ Partial Public Class Form1
         ' strings.
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", Nothing) Is Nothing Then
             MyDwordValue = 1
-            ' With RegistryValueKind.String the integer is written as its text, so 1 is stored as
+            ' With RegistryValueKind.String the integer is passed as its text, so 1 is stored as
             ' "1" and reads back as a String.
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", MyDwordValue, RegistryValueKind.String)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", CStr(MyDwordValue), RegistryValueKind.String)
         End If
         Dim MyKeyValue1 As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", Nothing)
         Dim MyASCIIEncoding As ASCIIEncoding = New ASCIIEncoding()
@@ -235,7 +235,7 @@ Partial Public Class Form1
 
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", Nothing) Is Nothing Then
             MyDwordValue = 1
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", MyDwordValue, RegistryValueKind.String)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", CStr(MyDwordValue), RegistryValueKind.String)
         End If
         Dim MyKeyValue2 As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", Nothing)
         Dim MyASCIIEncoding1 As ASCIIEncoding = New ASCIIEncoding()
@@ -282,18 +282,18 @@ Partial Public Class Form1
         ' text throws.
         If TextBox1002.Text = 1 Then
             MyDwordValue = 1
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", MyDwordValue, RegistryValueKind.String)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", CStr(MyDwordValue), RegistryValueKind.String)
         ElseIf TextBox1002.Text = 0 Then
             MyDwordValue = 0
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", MyDwordValue, RegistryValueKind.String)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", CStr(MyDwordValue), RegistryValueKind.String)
         End If
 
         If TextBox1003.Text = 1 Then
             MyDwordValue = 1
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", MyDwordValue, RegistryValueKind.String)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", CStr(MyDwordValue), RegistryValueKind.String)
         ElseIf TextBox1003.Text = 0 Then
             MyDwordValue = 0
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", MyDwordValue, RegistryValueKind.String)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", CStr(MyDwordValue), RegistryValueKind.String)
         End If
 
         ' The read-back replaces the typed text in TextBox1002 and 1003 with the stored strings.

@@ -295,12 +295,12 @@ Partial Public Class Form1
         Dim value2 As Integer
         Dim value3 As Integer
 
-        ' With RegistryValueKind.String, SetValue stores the integer as its text, so the new value
+        ' With RegistryValueKind.String the integer is passed as its text, so the new value
         ' holds "0". An existing value is left as it is.
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableH264", Nothing) Is Nothing Then
 
             value1 = 0
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableH264", value1, RegistryValueKind.String)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableH264", CStr(value1), RegistryValueKind.String)
 
         End If
 
@@ -315,7 +315,7 @@ Partial Public Class Form1
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableVC1", Nothing) Is Nothing Then
 
             value2 = 0
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableVC1", value2, RegistryValueKind.String)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableVC1", CStr(value2), RegistryValueKind.String)
 
         End If
 
@@ -327,7 +327,7 @@ Partial Public Class Form1
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", Nothing) Is Nothing Then
 
             value3 = 0
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", value3, RegistryValueKind.String)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", CStr(value3), RegistryValueKind.String)
 
         End If
 
@@ -362,11 +362,11 @@ Partial Public Class Form1
         ' Only 1 and 0 are written, both stored as string values. Other text writes nothing and is
         ' replaced by the stored value below.
         If TextBox1101.Text = 1 Then
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableH264", 1, RegistryValueKind.String)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableH264", "1", RegistryValueKind.String)
 
         ElseIf TextBox1101.Text = 0 Then
 
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableH264", 0, RegistryValueKind.String)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableH264", "0", RegistryValueKind.String)
 
         End If
 
@@ -416,5 +416,16 @@ Partial Public Class Form1
 
         Next
 
+    End Sub
+
+    ''' <summary>
+    ''' Repaints the box whose text changed, so the new text shows at once.
+    ''' </summary>
+    Private Sub TextBox_TextChanged(sender As System.Object, e As System.EventArgs)
+        CType(sender, TextBox).Refresh()
+    End Sub
+
+    Private Sub Form1_Click(sender As System.Object, e As System.EventArgs) Handles Me.Click
+        UpdateControls(Me)
     End Sub
 End Class

@@ -1,0 +1,133 @@
+Public Class Form1Tests
+    Public Sub New()
+        ClearAdapterKey()
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsElevenTabsAndSystemInfo()
+        Using f = NewForm1()
+            Assert.Equal(11, f.TabControl1.TabPages.Count)
+            For Each Box In {f.TextBox101, f.TextBox102, f.TextBox103, f.TextBox104}
+                Assert.Matches("^\d+ MB$", Box.Text)
+            Next
+            Assert.Equal(Environment.MachineName, f.TextBox105.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CatalystAIShowsAndWritesBinaryText()
+        Registry.SetValue(UmdKey, "CatalystAI", New Byte() {&H32, 0}, RegistryValueKind.Binary)
+        Using f = NewForm1()
+            Assert.Equal("2", f.TextBox801.Text)
+            f.TextBox801.Text = "1"
+            f.TextBox806.Text = "24"
+            f.ComboBox801.SelectedItem = "0 16 24 32"
+            ClickOn(f, f.TabPage8, f.Button801)
+        End Using
+        AssertStored(New Byte() {&H31, 0}, UmdKey, "CatalystAI")
+        AssertStored(New Byte() {&H32, &H34, 0, 0, 0}, UmdKey, "ForceZBufferDepth")
+        AssertStored(Text.Encoding.ASCII.GetBytes("0 16 24 32" & vbNullChar), UmdKey, "ForceZBufferDepth_SET")
+    End Sub
+
+    <Fact>
+    Public Sub OpenGLShowsAndWritesDwords()
+        Registry.SetValue(AdapterKey, "OGL_ThreadControl", 0, RegistryValueKind.DWord)
+        Using f = NewForm1()
+            Assert.Equal("0", f.TextBox401.Text)
+            f.TextBox402.Text = "1"
+            ClickOn(f, f.TabPage4, f.Button401)
+        End Using
+        AssertStored(1, AdapterKey, "DisableOGL10BitPixelFormats")
+        AssertStored(0, AdapterKey, "OGL_ThreadControl")
+    End Sub
+
+    <Fact>
+    Public Sub AntiAliasingSelectsAndWritesUnicodeText()
+        Registry.SetValue(UmdKey, "AntiAlias", New Byte() {&H32, 0}, RegistryValueKind.Binary)
+        Using f = NewForm1()
+            Assert.Equal(Of Object)("User Defined", f.ComboBox501.SelectedItem)
+            f.ComboBox503.SelectedItem = "Edge-detect"
+            ClickOn(f, f.TabPage5, f.Button501)
+        End Using
+        AssertStored(New Byte() {&H33, 0}, UmdKey, "AAF")
+    End Sub
+
+    <Fact>
+    Public Sub AnisotropicFilteringSelectsAndWrites()
+        Registry.SetValue(UmdKey, "AnisoDegree", Text.Encoding.Unicode.GetBytes("8"), RegistryValueKind.Binary)
+        Registry.SetValue(AdapterKey, "AnisotropyOptimise", "0", RegistryValueKind.String)
+        Using f = NewForm1()
+            Assert.Equal(Of Object)("8x", f.ComboBox1001.SelectedItem)
+            Assert.Equal("0", f.TextBox1002.Text)
+            f.ComboBox1001.SelectedItem = "16x"
+            f.TextBox1003.Text = "0"
+            ClickOn(f, f.TabPage10, f.Button1001)
+        End Using
+        AssertStored(Text.Encoding.Unicode.GetBytes("16"), UmdKey, "AnisoDegree")
+        AssertStored("0", AdapterKey, "TrilinearOptimise")
+    End Sub
+
+    <Fact>
+    Public Sub CrossFireXSelectsAndWrites()
+        Registry.SetValue(UmdKey, "MVPUMode", New Byte() {&H32, 0, 0, 0}, RegistryValueKind.Binary)
+        Registry.SetValue(AdapterKey, "PP_ULPSDelayIntervalInMilliSeconds", 50000, RegistryValueKind.DWord)
+        Using f = NewForm1()
+            Assert.Equal(Of Object)("Scissors", f.ComboBox601.SelectedItem)
+            Assert.Equal("50000", f.TextBox602.Text)
+            f.TextBox601.Text = "1"
+            f.ComboBox601.SelectedItem = "Super AA"
+            ClickOn(f, f.TabPage6, f.Button601)
+        End Using
+        AssertStored(1, AdapterKey, "EnableUlps")
+        AssertStored(New Byte() {&H34, 0, 0, 0}, UmdKey, "MVPUMode")
+    End Sub
+
+    <Fact>
+    Public Sub AdvancedShowsAndWrites()
+        Registry.SetValue(AdapterKey, "DisablePCIEGen2Support", 1, RegistryValueKind.DWord)
+        Using f = NewForm1()
+            Assert.Equal("1", f.TextBox701.Text)
+            f.TextBox702.Text = "0"
+            f.TextBox703.Text = "1"
+            ClickOn(f, f.TabPage7, f.Button701)
+        End Using
+        AssertStored(0, AdapterKey, "DisablePCIEGen3Support")
+        AssertStored(New Byte() {&H31, 0}, UmdKey, "ForceDX10Only")
+    End Sub
+
+    <Fact>
+    Public Sub UVDShowsAndWritesStrings()
+        Registry.SetValue(AdapterKey, "HWUVD_DisableVC1", "1", RegistryValueKind.String)
+        Using f = NewForm1()
+            Assert.Equal("1", f.TextBox1102.Text)
+            f.TextBox1101.Text = "1"
+            ClickOn(f, f.TabPage11, f.Button1101)
+        End Using
+        AssertStored("1", AdapterKey, "HWUVD_DisableH264")
+    End Sub
+
+    <Fact>
+    Public Sub MissingValuesAreCreatedWithTheirDefaults()
+        NewForm1().Dispose()
+        AssertStored(1, AdapterKey, "OGL_ThreadControl")
+        AssertStored(-99, AdapterKey, "PP_GPUPowerDownEnabled")
+        AssertStored("1", AdapterKey, "AnisotropyOptimise")
+        AssertStored("0", AdapterKey, "HWUVD_DisableH264")
+        AssertStored(New Byte() {&H31, 0, 0, 0}, UmdKey, "GI")
+        AssertStored(New Byte() {&H2D, &H39, &H39}, UmdKey, "ForceDX10Only")
+    End Sub
+
+    <Fact>
+    Public Sub NumbersOutsideTheAcceptedSetWriteNothing()
+        Using f = NewForm1()
+            f.TextBox602.Text = "12345"
+            f.TextBox604.Text = "2"
+            ClickOn(f, f.TabPage6, f.Button601)
+            f.TextBox806.Text = "20"
+            ClickOn(f, f.TabPage8, f.Button801)
+        End Using
+        AssertStored(30000, AdapterKey, "PP_ULPSDelayIntervalInMilliSeconds")
+        AssertStored(-99, AdapterKey, "PP_GPUPowerDownEnabled")
+        AssertStored(New Byte() {&H30, 0}, UmdKey, "ForceZBufferDepth")
+    End Sub
+End Class
