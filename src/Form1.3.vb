@@ -179,7 +179,7 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASTT", New Byte() {48, 0}, RegistryValueKind.Binary)
         End If
         Dim l As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASD", Nothing)
-        Dim StrEncode1 As New System.Text.ASCIIEncoding
+        Dim StrEncode1 As New System.Text.UnicodeEncoding
         Dim valOne1 As String
         valOne1 = StrEncode1.GetString(l)
         ' ASD is only shown in this box. It plays no part in choosing the ComboBox502 entry.
@@ -254,7 +254,7 @@ Partial Public Class Form1
 
 
         Dim k1 As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AntiAliasSamples", Nothing)
-        Dim StrEncode5 As New System.Text.ASCIIEncoding
+        Dim StrEncode5 As New System.Text.UnicodeEncoding
         Dim valOne5 As String
         valOne5 = StrEncode5.GetString(k1)
         TextBox506.Text = valOne5

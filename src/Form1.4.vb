@@ -121,8 +121,7 @@ Partial Public Class Form1
 
         'Show ASD
         MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASD", Nothing)
-        MyASCIIEncoding = New ASCIIEncoding()
-        InStr = MyASCIIEncoding.GetString(MyKeyValue)
+        InStr = New UnicodeEncoding().GetString(MyKeyValue)
         TextBox502.Text = InStr
 
         'Show ASE
@@ -145,8 +144,7 @@ Partial Public Class Form1
 
         'Show AntiAliasSamples
         MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AntiAliasSamples", Nothing)
-        MyASCIIEncoding = New ASCIIEncoding()
-        InStr = MyASCIIEncoding.GetString(MyKeyValue)
+        InStr = New UnicodeEncoding().GetString(MyKeyValue)
         TextBox506.Text = InStr
 
         'Show EQAA

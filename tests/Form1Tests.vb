@@ -47,9 +47,18 @@ Public Class Form1Tests
         Using f = NewForm1()
             Assert.Equal(Of Object)("User Defined", f.ComboBox501.SelectedItem)
             f.ComboBox503.SelectedItem = "Edge-detect"
+            f.ComboBox502.SelectedItem = "Multi-sample AA"
+            f.ComboBox504.SelectedItem = "Standard:16"
             ClickOn(f, f.TabPage5, f.Button501)
+            Assert.Equal("-1", f.TextBox502.Text)
         End Using
         AssertStored(New Byte() {&H33, 0}, UmdKey, "AAF")
+        AssertStored(Text.Encoding.Unicode.GetBytes("16"), UmdKey, "AntiAliasSamples")
+        ' Written as UTF-16 text, "16" and "-1" read back whole.
+        Using f = NewForm1()
+            Assert.Equal(Of Object)("Standard:16", f.ComboBox504.SelectedItem)
+            Assert.Equal("-1", f.TextBox502.Text)
+        End Using
     End Sub
 
     <Fact>
