@@ -29,6 +29,32 @@ Partial Class Form1
         Me.Refresh()
         TabPage1.Refresh()
     End Sub
+
+    ''' <summary>
+    ''' Shows the driver's own values. It only reads them and creates none, so a missing key or
+    ''' value leaves its box empty.
+    ''' </summary>
+    Private Sub TabPage2_(sender As System.Object, e As System.EventArgs) Handles TabPage2.TextChanged, TabPage2.Click
+        TextBox201.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "Catalyst_Version", Nothing)
+        TextBox202.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DriverDesc", Nothing)
+        TextBox203.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DriverVersion", Nothing)
+        TextBox204.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ReleaseVersion", Nothing)
+        TextBox205.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "InfSection", Nothing)
+        TextBox206.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ProviderName", Nothing)
+        ' The hardware information is binary: UTF-16 text, and the memory size as a 4-byte
+        ' little-endian count of bytes, shown in MB as TabPage1 shows memory.
+        Dim BiosString As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.BiosString", Nothing)
+        If BiosString IsNot Nothing Then TextBox207.Text = System.Text.Encoding.Unicode.GetString(BiosString)
+        Dim ChipType As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.ChipType", Nothing)
+        If ChipType IsNot Nothing Then TextBox208.Text = System.Text.Encoding.Unicode.GetString(ChipType)
+        Dim DacType As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.DacType", Nothing)
+        If DacType IsNot Nothing Then TextBox209.Text = System.Text.Encoding.Unicode.GetString(DacType)
+        Dim MemorySize As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.MemorySize", Nothing)
+        If MemorySize IsNot Nothing Then TextBox2010.Text = Double.Parse((BitConverter.ToUInt32(MemorySize, 0) / (1024 * 1024)).ToString("##0")) & " MB"
+        TextBox2011.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MatchingDeviceId", Nothing)
+        Me.Refresh()
+        TabPage2.Refresh()
+    End Sub
 #End Region
 
 End Class

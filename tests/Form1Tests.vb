@@ -15,6 +15,24 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub DriverInfoShowsTheDriversValuesOrNothing()
+        Registry.SetValue(AdapterKey, "DriverDesc", "Test Adapter", RegistryValueKind.String)
+        Registry.SetValue(AdapterKey, "HardwareInformation.ChipType", Text.Encoding.Unicode.GetBytes("Chip X" & vbNullChar), RegistryValueKind.Binary)
+        Registry.SetValue(AdapterKey, "HardwareInformation.MemorySize", BitConverter.GetBytes(2147483648UI), RegistryValueKind.Binary)
+        Using f = NewForm1()
+            Assert.Equal("Test Adapter", f.TextBox202.Text)
+            Assert.Equal("Chip X", f.TextBox208.Text)
+            Assert.Equal("2048 MB", f.TextBox2010.Text)
+        End Using
+        ClearAdapterKey()
+        Using f = NewForm1()
+            For Each Box In {f.TextBox201, f.TextBox202, f.TextBox203, f.TextBox204, f.TextBox205, f.TextBox206, f.TextBox207, f.TextBox208, f.TextBox209, f.TextBox2010, f.TextBox2011}
+                Assert.Equal("", Box.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CatalystAIShowsAndWritesBinaryText()
         Registry.SetValue(UmdKey, "CatalystAI", New Byte() {&H32, 0}, RegistryValueKind.Binary)
         Using f = NewForm1()
