@@ -121,6 +121,28 @@ Partial Public Class Form1
         TabPage3.Refresh()
     End Sub
     ''' <summary>
+    ''' Runs when the tab's Text property changes. Like TabPage4_, it creates each switch that
+    ''' Button301_Click writes when the name is absent, then reads it into its box.
+    ''' </summary>
+    Private Sub TabPage3_(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage3.TextChanged
+        Dim Names As String() = {"MTEnable", "MTMinWorkerThreads", "MTMaxWorkerThreads", "WTD_EXECMODEL", "ExportWBuffer", "FastColorClear", "FastColorClearPrimary", "ColorCompression", "ColorFill", "ForceCompressedStencil", "FastZClearEnabled"}
+        Dim Boxes As TextBox() = {TextBox301, TextBox302, TextBox303, TextBox304, TextBox305, TextBox306, TextBox307, TextBox308, TextBox309, TextBox3010, TextBox3011}
+        For i As Integer = 0 To Names.Length - 1
+            ' The first four are DWORDs, created as 0; the others strings, created as "0", the
+            ' kinds Button301_Click writes.
+            If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", Names(i), Nothing) Is Nothing Then
+                If i < 4 Then
+                    My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", Names(i), 0, Microsoft.Win32.RegistryValueKind.DWord)
+                Else
+                    My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", Names(i), "0", Microsoft.Win32.RegistryValueKind.String)
+                End If
+            End If
+            Boxes(i).Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", Names(i), Nothing)
+        Next
+        Me.Refresh()
+        TabPage3.Refresh()
+    End Sub
+    ''' <summary>
     ''' Runs when the tab's Text property changes, not when the tab is selected. For each OpenGL
     ''' switch it first creates the value if the name is absent, then reads it back into its box.
     ''' </summary>

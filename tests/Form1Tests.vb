@@ -48,6 +48,21 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub Direct3DShowsAndWritesDwordsAndStrings()
+        Registry.SetValue(AdapterKey, "MTMaxWorkerThreads", 8, RegistryValueKind.DWord)
+        Registry.SetValue(AdapterKey, "ColorFill", "1", RegistryValueKind.String)
+        Using f = NewForm1()
+            Assert.Equal("8", f.TextBox303.Text)
+            Assert.Equal("1", f.TextBox309.Text)
+            f.TextBox301.Text = "1"
+            f.TextBox3011.Text = "1"
+            ClickOn(f, f.TabPage3, f.Button301)
+        End Using
+        AssertStored(1, AdapterKey, "MTEnable")
+        AssertStored("1", AdapterKey, "FastZClearEnabled")
+    End Sub
+
+    <Fact>
     Public Sub OpenGLShowsAndWritesDwords()
         Registry.SetValue(AdapterKey, "OGL_ThreadControl", 0, RegistryValueKind.DWord)
         Using f = NewForm1()
@@ -137,6 +152,8 @@ Public Class Form1Tests
     Public Sub MissingValuesAreCreatedWithTheirDefaults()
         NewForm1().Dispose()
         AssertStored(1, AdapterKey, "OGL_ThreadControl")
+        AssertStored(0, AdapterKey, "MTEnable")
+        AssertStored("0", AdapterKey, "FastColorClear")
         AssertStored(-99, AdapterKey, "PP_GPUPowerDownEnabled")
         AssertStored("1", AdapterKey, "AnisotropyOptimise")
         AssertStored("0", AdapterKey, "HWUVD_DisableH264")
@@ -150,11 +167,14 @@ Public Class Form1Tests
             f.TextBox602.Text = "12345"
             f.TextBox604.Text = "2"
             ClickOn(f, f.TabPage6, f.Button601)
+            f.TextBox302.Text = "5"
+            ClickOn(f, f.TabPage3, f.Button301)
             f.TextBox806.Text = "20"
             ClickOn(f, f.TabPage8, f.Button801)
         End Using
         AssertStored(30000, AdapterKey, "PP_ULPSDelayIntervalInMilliSeconds")
         AssertStored(-99, AdapterKey, "PP_GPUPowerDownEnabled")
         AssertStored(New Byte() {&H30, 0}, UmdKey, "ForceZBufferDepth")
+        AssertStored(0, AdapterKey, "MTMinWorkerThreads")
     End Sub
 End Class
