@@ -149,6 +149,28 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ResolutionsListsTheModesAndChangesTheCurrentOne()
+        Dim Current As New SoldeTo.Form1.DEVMODE
+        Using f = NewForm1()
+            Dim Listed = f.lvResolutions.Items.Cast(Of ListViewItem)().Select(Function(Row) String.Join(" ", Row.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(Cell) Cell.Text))).ToArray()
+            Assert.Equal({"640 480 32 60", "800 600 32 60", "1024 768 16 60", "1024 768 32 60", "1280 1024 32 75"}, Listed)
+            Dim Chosen = f.lvResolutions.Items(1).SubItems
+            f.TextBox1.Text = Chosen(0).Text
+            f.TextBox2.Text = Chosen(1).Text
+            f.TextBox3.Text = Chosen(2).Text
+            f.TextBox4.Text = Chosen(3).Text
+            Assert.Equal(0, ClosingMessageBoxes(Sub() ClickOn(f, f.TabPage9, f.Button1)))
+            Assert.True(SoldeTo.Form1.EnumDisplaySettings(Nothing, -1, Current))
+            Assert.Equal({800, 600, 32, 60}, {Current.dmPelsWidth, Current.dmPelsHeight, Current.dmBitsPerPel, Current.dmDisplayFrequency})
+            ' A mode the display doesn't have leaves the current one and tells the user.
+            f.TextBox1.Text = "1234"
+            Assert.Equal(1, ClosingMessageBoxes(Sub() ClickOn(f, f.TabPage9, f.Button1)))
+            Assert.True(SoldeTo.Form1.EnumDisplaySettings(Nothing, -1, Current))
+            Assert.Equal(800, Current.dmPelsWidth)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MissingValuesAreCreatedWithTheirDefaults()
         NewForm1().Dispose()
         AssertStored(1, AdapterKey, "OGL_ThreadControl")

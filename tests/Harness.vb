@@ -9,20 +9,29 @@ Friend Module Harness
         Registry.LocalMachine.DeleteSubKeyTree(AdapterKey.Substring("HKEY_LOCAL_MACHINE\".Length), False)
     End Sub
 
-    ''' <summary>Builds Form1, closing the three message boxes that TabPage5_ shows on the way.</summary>
-    Friend Function NewForm1() As SoldeTo.Form1
+    ''' <summary>Runs the action, closing each message box it shows; returns how many it closed.</summary>
+    Friend Function ClosingMessageBoxes(action As Action) As Integer
+        Dim Closed As Integer = 0
         Dim Closer As New Timer With {.Interval = 50}
         AddHandler Closer.Tick, Sub()
                                     For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                        If Not TypeOf Open Is SoldeTo.Form1 Then Open.Close()
+                                        If Not TypeOf Open Is SoldeTo.Form1 Then Open.Close() : Closed += 1
                                     Next
                                 End Sub
         Closer.Start()
         Try
-            Return New SoldeTo.Form1()
+            action()
         Finally
             Closer.Stop()
         End Try
+        Return Closed
+    End Function
+
+    ''' <summary>Builds Form1, closing the three message boxes that TabPage5_ shows on the way.</summary>
+    Friend Function NewForm1() As SoldeTo.Form1
+        Dim f As SoldeTo.Form1 = Nothing
+        ClosingMessageBoxes(Sub() f = New SoldeTo.Form1())
+        Return f
     End Function
 
     ''' <summary>Checks the stored value's kind as well: a DWORD comes back as Integer, a string as String, binary as Byte().</summary>
