@@ -12,107 +12,107 @@ Partial Public Class Form1
     ''' on its own. An exception on one write stops every switch after it.
     ''' </summary>
     Private Sub Button301_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button301.Click, Button301.MouseClick
-        ' Text is compared to a number, so the text is converted numerically. "1" and "1.0" both
-        ' match. Text that is not a number throws instead of being skipped.
-        If TextBox301.Text = 1 Then
+        ' Text is compared as text, so only "1" or "0" matches. Empty or other text is skipped
+        ' and the switches after it are still written.
+        If TextBox301.Text = "1" Then
             ' This is the display adapter device class key, and subkey 0000 is its first adapter
             ' instance. Writing under HKEY_LOCAL_MACHINE needs administrator rights, or SetValue
             ' throws. Values go to ControlSet001 by name, not through CurrentControlSet.
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTEnable", 1, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox301.Text = 0 Then
+        ElseIf TextBox301.Text = "0" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTEnable", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
         ' Only 0, 1, 2, 3, 4, 6, 8 and 12 are written. Any other number, such as 5, matches no
         ' branch and leaves the stored value as it was.
-        If TextBox302.Text = 12 Then
+        If TextBox302.Text = "12" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", 12, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox302.Text = 8 Then
+        ElseIf TextBox302.Text = "8" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", 8, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox302.Text = 6 Then
+        ElseIf TextBox302.Text = "6" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", 6, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox302.Text = 4 Then
+        ElseIf TextBox302.Text = "4" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", 4, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox302.Text = 3 Then
+        ElseIf TextBox302.Text = "3" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", 3, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox302.Text = 2 Then
+        ElseIf TextBox302.Text = "2" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", 2, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox302.Text = 1 Then
+        ElseIf TextBox302.Text = "1" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", 1, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox302.Text = 0 Then
+        ElseIf TextBox302.Text = "0" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMinWorkerThreads", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
 
         ' Same accepted set as the minimum. The two boxes are written independently, so entering
         ' min 8 and max 4 stores exactly those values.
-        If TextBox303.Text = 12 Then
+        If TextBox303.Text = "12" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", 12, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox303.Text = 8 Then
+        ElseIf TextBox303.Text = "8" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", 8, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox303.Text = 6 Then
+        ElseIf TextBox303.Text = "6" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", 6, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox303.Text = 4 Then
+        ElseIf TextBox303.Text = "4" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", 4, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox303.Text = 3 Then
+        ElseIf TextBox303.Text = "3" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", 3, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox303.Text = 2 Then
+        ElseIf TextBox303.Text = "2" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", 2, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox303.Text = 1 Then
+        ElseIf TextBox303.Text = "1" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", 1, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox303.Text = 0 Then
+        ElseIf TextBox303.Text = "0" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MTMaxWorkerThreads", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
         ' Like MTEnable and the two thread counts, this switch is stored as a DWORD.
-        If TextBox304.Text = 1 Then
+        If TextBox304.Text = "1" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "WTD_EXECMODEL", 1, Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox304.Text = 0 Then
+        ElseIf TextBox304.Text = "0" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "WTD_EXECMODEL", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
         ' From here on the switches use RegistryValueKind.String. The value is passed and stored as
         ' the text "1" or "0" (REG_SZ), not as a DWORD. Changing the kind changes how the stored value
         ' is typed.
-        If TextBox305.Text = 1 Then
+        If TextBox305.Text = "1" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ExportWBuffer", "1", Microsoft.Win32.RegistryValueKind.String)
-        ElseIf TextBox305.Text = 0 Then
+        ElseIf TextBox305.Text = "0" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ExportWBuffer", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 
-        If TextBox306.Text = 1 Then
+        If TextBox306.Text = "1" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastColorClear", "1", Microsoft.Win32.RegistryValueKind.String)
-        ElseIf TextBox306.Text = 0 Then
+        ElseIf TextBox306.Text = "0" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastColorClear", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 
-        If TextBox307.Text = 1 Then
+        If TextBox307.Text = "1" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastColorClearPrimary", "1", Microsoft.Win32.RegistryValueKind.String)
-        ElseIf TextBox307.Text = 0 Then
+        ElseIf TextBox307.Text = "0" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastColorClearPrimary", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 
-        If TextBox308.Text = 1 Then
+        If TextBox308.Text = "1" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ColorCompression", "1", Microsoft.Win32.RegistryValueKind.String)
-        ElseIf TextBox308.Text = 0 Then
+        ElseIf TextBox308.Text = "0" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ColorCompression", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 
-        If TextBox309.Text = 1 Then
+        If TextBox309.Text = "1" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ColorFill", "1", Microsoft.Win32.RegistryValueKind.String)
-        ElseIf TextBox309.Text = 0 Then
+        ElseIf TextBox309.Text = "0" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ColorFill", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 
-        If TextBox3010.Text = 1 Then
+        If TextBox3010.Text = "1" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceCompressedStencil", "1", Microsoft.Win32.RegistryValueKind.String)
-        ElseIf TextBox3010.Text = 0 Then
+        ElseIf TextBox3010.Text = "0" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "ForceCompressedStencil", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 
-        If TextBox3011.Text = 1 Then
+        If TextBox3011.Text = "1" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastZClearEnabled", "1", Microsoft.Win32.RegistryValueKind.String)
-        ElseIf TextBox3011.Text = 0 Then
+        ElseIf TextBox3011.Text = "0" Then
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "FastZClearEnabled", "0", Microsoft.Win32.RegistryValueKind.String)
         End If
 

@@ -17,63 +17,63 @@ Partial Public Class Form1
     Private Sub Button401_Click(sender As Object, e As EventArgs) Handles Button401.MouseClick, Button401.Click
 
 
-        ' The comparison converts the text to a number. Text such as "1.0" counts as 1. Any value
-        ' other than 0 or 1 writes nothing and leaves the existing DWORD as it is. Empty or
-        ' non-numeric text throws here, and the settings further down are then not written.
-        If TextBox401.Text = 1 Then
+        ' The comparison is on the text, so only "1" or "0" matches. Any other text, empty
+        ' included, writes nothing and leaves the existing DWORD as it is; the settings further
+        ' down are still written.
+        If TextBox401.Text = "1" Then
             ' {4D36E968-E325-11CE-BFC1-08002BE10318} is the Windows display adapter device class,
             ' and 0000 is its first instance key. SetValue creates the key if it is missing.
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGL_ThreadControl", 1, RegistryValueKind.DWord)
-        ElseIf TextBox401.Text = 0 Then
+        ElseIf TextBox401.Text = "0" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGL_ThreadControl", 0, RegistryValueKind.DWord)
 
         End If
 
-        If TextBox402.Text = 0 Then
+        If TextBox402.Text = "0" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableOGL10BitPixelFormats", 0, RegistryValueKind.DWord)
-        ElseIf TextBox402.Text = 1 Then
+        ElseIf TextBox402.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableOGL10BitPixelFormats", 1, RegistryValueKind.DWord)
 
         End If
 
-        If TextBox403.Text = 0 Then
+        If TextBox403.Text = "0" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", 0, RegistryValueKind.DWord)
-        ElseIf TextBox403.Text = 1 Then
+        ElseIf TextBox403.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", 1, RegistryValueKind.DWord)
 
         End If
 
-        If TextBox404.Text = 0 Then
+        If TextBox404.Text = "0" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLEnableTextureCompression", 0, RegistryValueKind.DWord)
-        ElseIf TextBox404.Text = 1 Then
+        ElseIf TextBox404.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLEnableTextureCompression", 1, RegistryValueKind.DWord)
 
         End If
 
-        If TextBox405.Text = 0 Then
+        If TextBox405.Text = "0" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLFastTrilinear", 0, RegistryValueKind.DWord)
-        ElseIf TextBox405.Text = 1 Then
+        ElseIf TextBox405.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLFastTrilinear", 1, RegistryValueKind.DWord)
 
         End If
 
-        If TextBox406.Text = 0 Then
+        If TextBox406.Text = "0" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLForceTextureCompressionRGB", 0, RegistryValueKind.DWord)
-        ElseIf TextBox406.Text = 1 Then
+        ElseIf TextBox406.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLForceTextureCompressionRGB", 1, RegistryValueKind.DWord)
 
         End If
 
-        If TextBox407.Text = 0 Then
+        If TextBox407.Text = "0" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLForceTextureCompressionRGBA", 0, RegistryValueKind.DWord)
-        ElseIf TextBox407.Text = 1 Then
+        ElseIf TextBox407.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLForceTextureCompressionRGBA", 1, RegistryValueKind.DWord)
 
         End If
 
-        If TextBox408.Text = 0 Then
+        If TextBox408.Text = "0" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "GLUse32BitTextures", 0, RegistryValueKind.DWord)
-        ElseIf TextBox408.Text = 1 Then
+        ElseIf TextBox408.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "GLUse32BitTextures", 1, RegistryValueKind.DWord)
 
         End If

@@ -90,21 +90,21 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AntiAliasSamples", MyBinaryValue, RegistryValueKind.Binary)
         End If
 
-        ' The text is converted to a number for this comparison, so non-numeric or empty text
-        ' throws; a number other than 0 or 1 leaves EQAA unchanged.
-        If TextBox507.Text = 1 Then
+        ' The text is compared as text; anything but "0" or "1", empty included, leaves EQAA
+        ' unchanged.
+        If TextBox507.Text = "1" Then
             MyBinaryValue = System.Text.Encoding.Unicode.GetBytes("1")
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EQAA", MyBinaryValue, RegistryValueKind.Binary)
-        ElseIf TextBox507.Text = 0 Then
+        ElseIf TextBox507.Text = "0" Then
             MyBinaryValue = System.Text.Encoding.Unicode.GetBytes("0")
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EQAA", MyBinaryValue, RegistryValueKind.Binary)
         End If
 
-        ' Same rule as EQAA: only 0 or 1 writes MLF, and non-numeric text throws.
-        If TextBox508.Text = 1 Then
+        ' Same rule as EQAA: only 0 or 1 writes MLF.
+        If TextBox508.Text = "1" Then
             MyBinaryValue = System.Text.Encoding.Unicode.GetBytes("1")
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MLF", MyBinaryValue, RegistryValueKind.Binary)
-        ElseIf TextBox508.Text = 0 Then
+        ElseIf TextBox508.Text = "0" Then
             MyBinaryValue = System.Text.Encoding.Unicode.GetBytes("0")
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MLF", MyBinaryValue, RegistryValueKind.Binary)
         End If
@@ -276,20 +276,20 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AnisoDegree", MyBinaryValue, RegistryValueKind.Binary)
         End If
 
-        ' Only 0 or 1 is written; other numbers leave the stored value unchanged, and non-numeric
-        ' text throws.
-        If TextBox1002.Text = 1 Then
+        ' Only 0 or 1 is written; any other text, empty included, leaves the stored value
+        ' unchanged.
+        If TextBox1002.Text = "1" Then
             MyDwordValue = 1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", CStr(MyDwordValue), RegistryValueKind.String)
-        ElseIf TextBox1002.Text = 0 Then
+        ElseIf TextBox1002.Text = "0" Then
             MyDwordValue = 0
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", CStr(MyDwordValue), RegistryValueKind.String)
         End If
 
-        If TextBox1003.Text = 1 Then
+        If TextBox1003.Text = "1" Then
             MyDwordValue = 1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", CStr(MyDwordValue), RegistryValueKind.String)
-        ElseIf TextBox1003.Text = 0 Then
+        ElseIf TextBox1003.Text = "0" Then
             MyDwordValue = 0
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", CStr(MyDwordValue), RegistryValueKind.String)
         End If

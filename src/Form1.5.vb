@@ -109,26 +109,26 @@ Partial Public Class Form1
     ''' write the same values.
     ''' </summary>
     Private Sub Button601_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button601.MouseClick, Button601.Click
-        ' Each text box is compared as a number, so text that is not numeric raises
-        ' InvalidCastException. The settings checked after that box are then not written.
-        If Me.TextBox601.Text = 0 Then
+        ' Each text box is compared as text. Text that matches no accepted value, empty
+        ' included, writes nothing for that box, and the settings after it are still written.
+        If Me.TextBox601.Text = "0" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "EnableUlps", 0, RegistryValueKind.DWord)
-        ElseIf Me.TextBox601.Text = 1 Then
+        ElseIf Me.TextBox601.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "EnableUlps", 1, RegistryValueKind.DWord)
         End If
         ' Only six intervals are written, 10000 to 60000 ms in steps of 10000. Any other number
         ' leaves the stored interval unchanged.
-        If Me.TextBox602.Text = 60000 Then
+        If Me.TextBox602.Text = "60000" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", 60000, RegistryValueKind.DWord)
-        ElseIf Me.TextBox602.Text = 50000 Then
+        ElseIf Me.TextBox602.Text = "50000" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", 50000, RegistryValueKind.DWord)
-        ElseIf Me.TextBox602.Text = 40000 Then
+        ElseIf Me.TextBox602.Text = "40000" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", 40000, RegistryValueKind.DWord)
-        ElseIf Me.TextBox602.Text = 30000 Then
+        ElseIf Me.TextBox602.Text = "30000" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", 30000, RegistryValueKind.DWord)
-        ElseIf Me.TextBox602.Text = 20000 Then
+        ElseIf Me.TextBox602.Text = "20000" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", 20000, RegistryValueKind.DWord)
-        ElseIf Me.TextBox602.Text = 10000 Then
+        ElseIf Me.TextBox602.Text = "10000" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", 10000, RegistryValueKind.DWord)
         End If
         ' The match is on item text, so renaming an item in the list without changing it here
@@ -159,24 +159,24 @@ Partial Public Class Form1
         End If
         ' Only 0 and 1 are written for these DWord switches. Any other value, including the -99
         ' given to missing entries, leaves the stored value as it is.
-        If Me.TextBox604.Text = 1 Then
+        If Me.TextBox604.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_GPUPowerDownEnabled", 1, RegistryValueKind.DWord)
-        ElseIf Me.TextBox604.Text = 0 Then
+        ElseIf Me.TextBox604.Text = "0" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_GPUPowerDownEnabled", 0, RegistryValueKind.DWord)
         End If
-        If Me.TextBox605.Text = 1 Then
+        If Me.TextBox605.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_EnableCFULPSPolicy", 1, RegistryValueKind.DWord)
-        ElseIf Me.TextBox605.Text = 0 Then
+        ElseIf Me.TextBox605.Text = "0" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_EnableCFULPSPolicy", 0, RegistryValueKind.DWord)
         End If
-        If Me.TextBox606.Text = 0 Then
+        If Me.TextBox606.Text = "0" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableFireGLCrossfire", 0, RegistryValueKind.DWord)
-        ElseIf Me.TextBox606.Text = 1 Then
+        ElseIf Me.TextBox606.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableFireGLCrossfire", 1, RegistryValueKind.DWord)
         End If
-        If Me.TextBox607.Text = 0 Then
+        If Me.TextBox607.Text = "0" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableCrossFire", 0, RegistryValueKind.DWord)
-        ElseIf Me.TextBox607.Text = 1 Then
+        ElseIf Me.TextBox607.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableCrossFire", 1, RegistryValueKind.DWord)
         End If
         ' Re-reading after the writes makes each box show what is actually stored. A box whose

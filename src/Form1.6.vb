@@ -11,9 +11,9 @@ Partial Public Class Form1
     ''' every step here must stay safe to repeat.
     ''' </summary>
     Private Sub Button701_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button701.Click, Button701.MouseClick
-        ' The text is converted to a number for this comparison. Numeric text other than 0 or 1,
-        ' such as 2, writes nothing, and non-numeric or empty text throws before any write.
-        If TextBox701.Text = 0 Then
+        ' The text is compared as text. Any text other than "0" or "1", such as 2 or an empty
+        ' box, writes nothing for that box.
+        If TextBox701.Text = "0" Then
             ' The key is the display adapter device class, instance 0000, addressed through
             ' ControlSet001 rather than CurrentControlSet. Writing under HKEY_LOCAL_MACHINE needs
             ' administrator rights.
@@ -21,33 +21,33 @@ Partial Public Class Form1
                    "DisablePCIEGen2Support", _
                    0, _
                    Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox701.Text = 1 Then
+        ElseIf TextBox701.Text = "1" Then
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", _
                    "DisablePCIEGen2Support", _
                    1, _
                    Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
-        If TextBox702.Text = 0 Then
+        If TextBox702.Text = "0" Then
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", _
                    "DisablePCIEGen3Support", _
                    0, _
                    Microsoft.Win32.RegistryValueKind.DWord)
-        ElseIf TextBox702.Text = 1 Then
+        ElseIf TextBox702.Text = "1" Then
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", _
                    "DisablePCIEGen3Support", _
                    1, _
                    Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
-        If TextBox703.Text = 0 Then
+        If TextBox703.Text = "0" Then
             ' This setting lives in the UMD subkey and is stored as Binary, not DWord like the two
             ' above. The read-back below depends on that type.
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", _
                    "ForceDX10Only", _
                    New Byte() {48, &H0}, _
                    Microsoft.Win32.RegistryValueKind.Binary)
-        ElseIf TextBox703.Text = 1 Then
+        ElseIf TextBox703.Text = "1" Then
             Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", _
                    "ForceDX10Only", _
                    New Byte() {49, &H0}, _

@@ -45,10 +45,10 @@ Partial Public Class Form1
         Dim result9 As String
         Dim result10 As String
 
-        ' The text is compared with a number, so it is converted numerically: "0" and "00" both
-        ' match. Text that is not a number makes the comparison throw, so no later field is
+        ' The text is compared as text, so "0" matches and "00" does not. Text that matches no
+        ' accepted value writes nothing for that field, and the later fields are still
         ' written.
-        If TextBox801.Text = 0 Then
+        If TextBox801.Text = "0" Then
             ' Values are stored as ASCII digit characters followed by zero bytes, not as numbers.
             ' For example, 0 becomes {&H30, &H0}. The key is adapter instance 0000 under the
             ' Display adapter class GUID. Writing under HKEY_LOCAL_MACHINE needs an elevated
@@ -57,12 +57,12 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "CatalystAI", s1xsd, RegistryValueKind.Binary)
 
 
-        ElseIf TextBox801.Text = 1 Then
+        ElseIf TextBox801.Text = "1" Then
 
             Dim s1xsd As Byte() = {&H31, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "CatalystAI", s1xsd, RegistryValueKind.Binary)
 
-        ElseIf TextBox801.Text = 2 Then
+        ElseIf TextBox801.Text = "2" Then
 
             Dim s1xsd As Byte() = {&H32, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "CatalystAI", s1xsd, RegistryValueKind.Binary)
@@ -71,24 +71,24 @@ Partial Public Class Form1
 
         ' CatalystAI, SurfaceFormatReplacements, TFQ and HighQualityAF use one digit plus one zero
         ' byte. Keep each name's byte length when adding values.
-        If TextBox802.Text = 0 Then
+        If TextBox802.Text = "0" Then
             Dim s1xsd As Byte() = {&H30, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "SurfaceFormatReplacements", s1xsd, RegistryValueKind.Binary)
 
-        ElseIf TextBox802.Text = 1 Then
+        ElseIf TextBox802.Text = "1" Then
             Dim s1xsd As Byte() = {&H31, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "SurfaceFormatReplacements", s1xsd, RegistryValueKind.Binary)
 
         End If
 
-        If TextBox803.Text = 2 Then
+        If TextBox803.Text = "2" Then
             Dim s1xsd As Byte() = {&H32, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", s1xsd, RegistryValueKind.Binary)
-        ElseIf TextBox803.Text = 1 Then
+        ElseIf TextBox803.Text = "1" Then
             Dim s1xsd As Byte() = {&H31, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", s1xsd, RegistryValueKind.Binary)
 
-        ElseIf TextBox803.Text = 0 Then
+        ElseIf TextBox803.Text = "0" Then
             Dim s1xsd As Byte() = {&H30, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", s1xsd, RegistryValueKind.Binary)
 
@@ -96,22 +96,22 @@ Partial Public Class Form1
 
         ' EnableTripleBuffering, ExportCompressedTex, ForceZBufferDepth, GI, TextureLod and
         ' TextureOpt end in three zero bytes instead of one.
-        If TextBox804.Text = 1 Then
+        If TextBox804.Text = "1" Then
             Dim s1xsd As Byte() = {&H31, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EnableTripleBuffering", s1xsd, RegistryValueKind.Binary)
 
 
-        ElseIf TextBox804.Text = 0 Then
+        ElseIf TextBox804.Text = "0" Then
 
             Dim s1xsd As Byte() = {&H30, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EnableTripleBuffering", s1xsd, RegistryValueKind.Binary)
         End If
 
-        If TextBox805.Text = 1 Then
+        If TextBox805.Text = "1" Then
             Dim s1xsd As Byte() = {&H31, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ExportCompressedTex", s1xsd, RegistryValueKind.Binary)
 
-        ElseIf TextBox805.Text = 0 Then
+        ElseIf TextBox805.Text = "0" Then
 
             Dim s1xsd As Byte() = {&H30, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ExportCompressedTex", s1xsd, RegistryValueKind.Binary)
@@ -119,19 +119,19 @@ Partial Public Class Form1
         End If
 
         ' Only 0, 16, 24 and 32 are accepted. Any other depth writes nothing.
-        If TextBox806.Text = 0 Then
+        If TextBox806.Text = "0" Then
             Dim s1xsd As Byte() = {&H30, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", s1xsd, RegistryValueKind.Binary)
 
-        ElseIf TextBox806.Text = 16 Then
+        ElseIf TextBox806.Text = "16" Then
             ' 16 is the two ASCII digits &H31 &H36 followed by three zero bytes. 24 and 32 are
             ' built the same way.
             Dim s1xsd As Byte() = {&H31, &H36, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", s1xsd, RegistryValueKind.Binary)
-        ElseIf TextBox806.Text = 24 Then
+        ElseIf TextBox806.Text = "24" Then
             Dim s1xsd As Byte() = {&H32, &H34, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", s1xsd, RegistryValueKind.Binary)
-        ElseIf TextBox806.Text = 32 Then
+        ElseIf TextBox806.Text = "32" Then
             Dim s1xsd As Byte() = {&H33, &H32, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", s1xsd, RegistryValueKind.Binary)
         End If
@@ -153,21 +153,21 @@ Partial Public Class Form1
 
         End If
 
-        If TextBox808.Text = 0 Then
+        If TextBox808.Text = "0" Then
             Dim s1xsd As Byte() = {&H30, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "GI", s1xsd, RegistryValueKind.Binary)
 
-        ElseIf TextBox808.Text = 1 Then
+        ElseIf TextBox808.Text = "1" Then
 
             Dim s1xsd As Byte() = {&H31, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "GI", s1xsd, RegistryValueKind.Binary)
         End If
 
-        If TextBox809.Text = 1 Then
+        If TextBox809.Text = "1" Then
             Dim s1xsd As Byte() = {&H31, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "HighQualityAF", s1xsd, RegistryValueKind.Binary)
 
-        ElseIf TextBox809.Text = 0 Then
+        ElseIf TextBox809.Text = "0" Then
 
             Dim s1xsd As Byte() = {&H30, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "HighQualityAF", s1xsd, RegistryValueKind.Binary)
@@ -175,19 +175,19 @@ Partial Public Class Form1
         End If
 
 
-        If TextBox8010.Text = 3 Then
+        If TextBox8010.Text = "3" Then
             Dim s1xsd As Byte() = {&H33, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", s1xsd, RegistryValueKind.Binary)
 
-        ElseIf TextBox8010.Text = 2 Then
+        ElseIf TextBox8010.Text = "2" Then
 
             Dim s1xsd As Byte() = {&H32, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", s1xsd, RegistryValueKind.Binary)
-        ElseIf TextBox8010.Text = 1 Then
+        ElseIf TextBox8010.Text = "1" Then
 
             Dim s1xsd As Byte() = {&H31, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", s1xsd, RegistryValueKind.Binary)
-        ElseIf TextBox8010.Text = 0 Then
+        ElseIf TextBox8010.Text = "0" Then
 
             Dim s1xsd As Byte() = {&H30, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", s1xsd, RegistryValueKind.Binary)
@@ -195,11 +195,11 @@ Partial Public Class Form1
         End If
 
 
-        If TextBox8011.Text = 1 Then
+        If TextBox8011.Text = "1" Then
             Dim s1xsd As Byte() = {&H31, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureOpt", s1xsd, RegistryValueKind.Binary)
 
-        ElseIf TextBox8011.Text = 0 Then
+        ElseIf TextBox8011.Text = "0" Then
 
             Dim s1xsd As Byte() = {&H30, &H0, &H0, &H0}
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureOpt", s1xsd, RegistryValueKind.Binary)
@@ -361,10 +361,10 @@ Partial Public Class Form1
 
         ' Only 1 and 0 are written, both stored as string values. Other text writes nothing and is
         ' replaced by the stored value below.
-        If TextBox1101.Text = 1 Then
+        If TextBox1101.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableH264", "1", RegistryValueKind.String)
 
-        ElseIf TextBox1101.Text = 0 Then
+        ElseIf TextBox1101.Text = "0" Then
 
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableH264", "0", RegistryValueKind.String)
 

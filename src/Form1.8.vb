@@ -79,11 +79,12 @@ Partial Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim Mode As New DEVMODE
         Mode.dmSize = CShort(Marshal.SizeOf(GetType(DEVMODE)))
-        ' Each text is converted to a number, so text that is not a number throws here.
-        Mode.dmPelsWidth = TextBox1.Text
-        Mode.dmPelsHeight = TextBox2.Text
-        Mode.dmBitsPerPel = TextBox3.Text
-        Mode.dmDisplayFrequency = TextBox4.Text
+        ' Val reads each text's leading number; empty or other text gives 0, a mode the display
+        ' refuses, so the user is told below.
+        Mode.dmPelsWidth = Val(TextBox1.Text)
+        Mode.dmPelsHeight = Val(TextBox2.Text)
+        Mode.dmBitsPerPel = Val(TextBox3.Text)
+        Mode.dmDisplayFrequency = Val(TextBox4.Text)
         Mode.dmFields = DM_PELSWIDTH Or DM_PELSHEIGHT Or DM_BITSPERPEL Or DM_DISPLAYFREQUENCY
         Dim Result As Integer = ChangeDisplaySettings(Mode, 0)
         If Result <> DISP_CHANGE_SUCCESSFUL Then

@@ -38,6 +38,7 @@ Public Class Form1Tests
         Using f = NewForm1()
             Assert.Equal("2", f.TextBox801.Text)
             f.TextBox801.Text = "1"
+            f.TextBox802.Text = ""
             f.TextBox806.Text = "24"
             f.ComboBox801.SelectedItem = "0 16 24 32"
             ClickOn(f, f.TabPage8, f.Button801)
@@ -55,6 +56,7 @@ Public Class Form1Tests
             Assert.Equal("8", f.TextBox303.Text)
             Assert.Equal("1", f.TextBox309.Text)
             f.TextBox301.Text = "1"
+            f.TextBox302.Text = ""
             f.TextBox3011.Text = "1"
             ClickOn(f, f.TabPage3, f.Button301)
         End Using
@@ -67,6 +69,7 @@ Public Class Form1Tests
         Registry.SetValue(AdapterKey, "OGL_ThreadControl", 0, RegistryValueKind.DWord)
         Using f = NewForm1()
             Assert.Equal("0", f.TextBox401.Text)
+            f.TextBox401.Text = "x"
             f.TextBox402.Text = "1"
             ClickOn(f, f.TabPage4, f.Button401)
         End Using
@@ -82,6 +85,7 @@ Public Class Form1Tests
             f.ComboBox503.SelectedItem = "Edge-detect"
             f.ComboBox502.SelectedItem = "Multi-sample AA"
             f.ComboBox504.SelectedItem = "Standard:16"
+            f.TextBox507.Text = ""
             ClickOn(f, f.TabPage5, f.Button501)
             Assert.Equal("-1", f.TextBox502.Text)
         End Using
@@ -102,6 +106,7 @@ Public Class Form1Tests
             Assert.Equal(Of Object)("8x", f.ComboBox1001.SelectedItem)
             Assert.Equal("0", f.TextBox1002.Text)
             f.ComboBox1001.SelectedItem = "16x"
+            f.TextBox1002.Text = ""
             f.TextBox1003.Text = "0"
             ClickOn(f, f.TabPage10, f.Button1001)
         End Using
@@ -117,6 +122,7 @@ Public Class Form1Tests
             Assert.Equal(Of Object)("Scissors", f.ComboBox601.SelectedItem)
             Assert.Equal("50000", f.TextBox602.Text)
             f.TextBox601.Text = "1"
+            f.TextBox602.Text = ""
             f.ComboBox601.SelectedItem = "Super AA"
             ClickOn(f, f.TabPage6, f.Button601)
         End Using
@@ -129,12 +135,14 @@ Public Class Form1Tests
         Registry.SetValue(AdapterKey, "DisablePCIEGen2Support", 1, RegistryValueKind.DWord)
         Using f = NewForm1()
             Assert.Equal("1", f.TextBox701.Text)
+            f.TextBox701.Text = ""
             f.TextBox702.Text = "0"
             f.TextBox703.Text = "1"
             ClickOn(f, f.TabPage7, f.Button701)
+            AssertStored(0, AdapterKey, "DisablePCIEGen3Support")
+            AssertStored(New Byte() {&H31, 0}, UmdKey, "ForceDX10Only")
+            Assert.Equal("1", f.TextBox701.Text)
         End Using
-        AssertStored(0, AdapterKey, "DisablePCIEGen3Support")
-        AssertStored(New Byte() {&H31, 0}, UmdKey, "ForceDX10Only")
     End Sub
 
     <Fact>
@@ -142,6 +150,9 @@ Public Class Form1Tests
         Registry.SetValue(AdapterKey, "HWUVD_DisableVC1", "1", RegistryValueKind.String)
         Using f = NewForm1()
             Assert.Equal("1", f.TextBox1102.Text)
+            f.TextBox1101.Text = "x"
+            ClickOn(f, f.TabPage11, f.Button1101)
+            Assert.Equal("0", f.TextBox1101.Text)
             f.TextBox1101.Text = "1"
             ClickOn(f, f.TabPage11, f.Button1101)
         End Using
@@ -164,6 +175,8 @@ Public Class Form1Tests
             Assert.Equal({800, 600, 32, 60}, {Current.dmPelsWidth, Current.dmPelsHeight, Current.dmBitsPerPel, Current.dmDisplayFrequency})
             ' A mode the display doesn't have leaves the current one and tells the user.
             f.TextBox1.Text = "1234"
+            Assert.Equal(1, ClosingMessageBoxes(Sub() ClickOn(f, f.TabPage9, f.Button1)))
+            f.TextBox2.Text = ""
             Assert.Equal(1, ClosingMessageBoxes(Sub() ClickOn(f, f.TabPage9, f.Button1)))
             Assert.True(SoldeTo.Form1.EnumDisplaySettings(Nothing, -1, Current))
             Assert.Equal(800, Current.dmPelsWidth)
