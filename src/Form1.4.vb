@@ -114,47 +114,47 @@ Partial Public Class Form1
         Dim InStr As String
 
         'Show AntiAlias
-        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AntiAlias", Nothing)
+        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AntiAlias", New Byte() {})
         MyASCIIEncoding = New ASCIIEncoding()
         InStr = MyASCIIEncoding.GetString(MyKeyValue)
         TextBox501.Text = InStr
 
         'Show ASD
-        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASD", Nothing)
+        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASD", New Byte() {})
         InStr = New UnicodeEncoding().GetString(MyKeyValue)
         TextBox502.Text = InStr
 
         'Show ASE
-        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASE", Nothing)
+        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASE", New Byte() {})
         MyASCIIEncoding = New ASCIIEncoding()
         InStr = MyASCIIEncoding.GetString(MyKeyValue)
         TextBox503.Text = InStr
 
         'Show ASTT
-        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASTT", Nothing)
+        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASTT", New Byte() {})
         MyASCIIEncoding = New ASCIIEncoding()
         InStr = MyASCIIEncoding.GetString(MyKeyValue)
         TextBox504.Text = InStr
 
         'Show AAF
-        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AAF", Nothing)
+        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AAF", New Byte() {})
         MyASCIIEncoding = New ASCIIEncoding()
         InStr = MyASCIIEncoding.GetString(MyKeyValue)
         TextBox505.Text = InStr
 
         'Show AntiAliasSamples
-        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AntiAliasSamples", Nothing)
+        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AntiAliasSamples", New Byte() {})
         InStr = New UnicodeEncoding().GetString(MyKeyValue)
         TextBox506.Text = InStr
 
         'Show EQAA
-        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EQAA", Nothing)
+        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EQAA", New Byte() {})
         MyASCIIEncoding = New ASCIIEncoding()
         InStr = MyASCIIEncoding.GetString(MyKeyValue)
         TextBox507.Text = InStr
 
         'Show MLF
-        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MLF", Nothing)
+        MyKeyValue = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MLF", New Byte() {})
         MyASCIIEncoding = New ASCIIEncoding()
         InStr = MyASCIIEncoding.GetString(MyKeyValue)
         TextBox508.Text = InStr
@@ -295,7 +295,7 @@ Partial Public Class Form1
         End If
 
         ' The read-back replaces the typed text in TextBox1002 and 1003 with the stored strings.
-        Dim MyKeyValue As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AnisoDegree", Nothing)
+        Dim MyKeyValue As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AnisoDegree", New Byte() {})
         Dim MyUnicodeEncoding As UnicodeEncoding = New UnicodeEncoding()
         Dim InStr As String = MyUnicodeEncoding.GetString(MyKeyValue)
         TextBox1001.Text = InStr

@@ -190,7 +190,7 @@ Partial Public Class Form1
         Dim PP_ULPSDelayIntervalInMilliSecondsValueen As New ASCIIEncoding
         Dim PP_ULPSDelayIntervalInMilliSecondsValueint As Long = PP_ULPSDelayIntervalInMilliSeconds
         Me.TextBox602.Text = PP_ULPSDelayIntervalInMilliSecondsValueint
-        Dim EnableUMDValue As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", Nothing)
+        Dim EnableUMDValue As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", New Byte() {})
         Dim EnableUMDValueen As New ASCIIEncoding
         Dim EnableUMDValuestring As String = EnableUMDValueen.GetString(EnableUMDValue)
         Me.TextBox603.Text = EnableUMDValuestring

@@ -77,7 +77,7 @@ Partial Public Class Form1
 
         Dim ForceDX10Only2 = _
   Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", _
-     "ForceDX10Only", Nothing)
+     "ForceDX10Only", New Byte() {})
         Dim ForceDX10Only As New System.Text.ASCIIEncoding()
 
         ' GetString needs the byte array that a Binary value returns. The bytes come back as text,

@@ -208,64 +208,64 @@ Partial Public Class Form1
 
         ' Reading starts only after all writes. This way every field shows the stored value,
         ' including names whose field was skipped above. GetString turns the zero bytes into null
-        ' characters in the text. Each name must already exist as a binary value. A missing one
-        ' comes back as Nothing, which GetString does not accept.
-        CatalystAI = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "CatalystAI", Nothing)
+        ' characters in the text. A name that has gone missing since the tab loaded reads as no
+        ' bytes, so its field shows empty.
+        CatalystAI = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "CatalystAI", New Byte() {})
         MyASCIIEncoding = New ASCIIEncoding
         result = MyASCIIEncoding.GetString(CatalystAI)
         TextBox801.Text = result
 
-        SurfaceFormatReplacements = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "SurfaceFormatReplacements", Nothing)
+        SurfaceFormatReplacements = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "SurfaceFormatReplacements", New Byte() {})
         MyASCIIEncoding6 = New ASCIIEncoding
         result6 = MyASCIIEncoding6.GetString(SurfaceFormatReplacements)
         TextBox802.Text = result6
-        TFQ = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", Nothing)
+        TFQ = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", New Byte() {})
         MyASCIIEncoding9 = New ASCIIEncoding
         result9 = MyASCIIEncoding9.GetString(TFQ)
         TextBox803.Text = result9
 
-        EnableTripleBuffering = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EnableTripleBuffering", Nothing)
+        EnableTripleBuffering = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EnableTripleBuffering", New Byte() {})
         MyASCIIEncoding1 = New ASCIIEncoding
         result1 = MyASCIIEncoding1.GetString(EnableTripleBuffering)
         TextBox804.Text = result1
 
-        ExportCompressedTex = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ExportCompressedTex", Nothing)
+        ExportCompressedTex = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ExportCompressedTex", New Byte() {})
         MyASCIIEncoding10 = New ASCIIEncoding
         result10 = MyASCIIEncoding10.GetString(ExportCompressedTex)
 
         TextBox805.Text = result10
 
-        ForceZBufferDepth = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", Nothing)
+        ForceZBufferDepth = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", New Byte() {})
         MyASCIIEncoding2 = New ASCIIEncoding
         result2 = MyASCIIEncoding2.GetString(ForceZBufferDepth)
 
         TextBox806.Text = result2
 
-        ForceZBufferDepth_SET = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth_SET", Nothing)
+        ForceZBufferDepth_SET = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth_SET", New Byte() {})
         MyASCIIEncoding3 = New ASCIIEncoding
         result3 = MyASCIIEncoding3.GetString(ForceZBufferDepth_SET)
 
         TextBox807.Text = result3
 
-        GI = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "GI", Nothing)
+        GI = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "GI", New Byte() {})
         MyASCIIEncoding4 = New ASCIIEncoding
         result4 = MyASCIIEncoding4.GetString(GI)
 
         TextBox808.Text = result4
 
-        HighQualityAF = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "HighQualityAF", Nothing)
+        HighQualityAF = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "HighQualityAF", New Byte() {})
         MyASCIIEncoding5 = New ASCIIEncoding
         result5 = MyASCIIEncoding5.GetString(HighQualityAF)
 
         TextBox809.Text = result5
-        TextureLod = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", Nothing)
+        TextureLod = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", New Byte() {})
         MyASCIIEncoding7 = New ASCIIEncoding
         result7 = MyASCIIEncoding7.GetString(TextureLod)
 
         TextBox8010.Text = result7
 
 
-        TextureOpt = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureOpt", Nothing)
+        TextureOpt = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureOpt", New Byte() {})
         MyASCIIEncoding8 = New ASCIIEncoding
         result8 = MyASCIIEncoding8.GetString(TextureOpt)
         TextBox8011.Text = result8

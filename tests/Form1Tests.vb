@@ -41,7 +41,10 @@ Public Class Form1Tests
             f.TextBox802.Text = ""
             f.TextBox806.Text = "24"
             f.ComboBox801.SelectedItem = "0 16 24 32"
+            f.TextBox803.Text = "5"
+            DeleteUmdValue("TFQ")
             ClickOn(f, f.TabPage8, f.Button801)
+            Assert.Equal("", f.TextBox803.Text)
         End Using
         AssertStored(New Byte() {&H31, 0}, UmdKey, "CatalystAI")
         AssertStored(New Byte() {&H32, &H34, 0, 0, 0}, UmdKey, "ForceZBufferDepth")
@@ -86,7 +89,10 @@ Public Class Form1Tests
             f.ComboBox502.SelectedItem = "Multi-sample AA"
             f.ComboBox504.SelectedItem = "Standard:16"
             f.TextBox507.Text = ""
+            f.TextBox508.Text = "2"
+            DeleteUmdValue("MLF")
             ClickOn(f, f.TabPage5, f.Button501)
+            Assert.Equal("", f.TextBox508.Text)
             Assert.Equal("-1", f.TextBox502.Text)
         End Using
         AssertStored(New Byte() {&H33, 0}, UmdKey, "AAF")
@@ -142,6 +148,11 @@ Public Class Form1Tests
             AssertStored(0, AdapterKey, "DisablePCIEGen3Support")
             AssertStored(New Byte() {&H31, 0}, UmdKey, "ForceDX10Only")
             Assert.Equal("1", f.TextBox701.Text)
+            ' A value gone since the tab loaded reads back as empty.
+            f.TextBox703.Text = "2"
+            DeleteUmdValue("ForceDX10Only")
+            ClickOn(f, f.TabPage7, f.Button701)
+            Assert.Equal("", f.TextBox703.Text)
         End Using
     End Sub
 

@@ -9,6 +9,12 @@ Friend Module Harness
         Registry.LocalMachine.DeleteSubKeyTree(AdapterKey.Substring("HKEY_LOCAL_MACHINE\".Length), False)
     End Sub
 
+    Friend Sub DeleteUmdValue(name As String)
+        Using Umd = Registry.LocalMachine.OpenSubKey(UmdKey.Substring("HKEY_LOCAL_MACHINE\".Length), True)
+            Umd.DeleteValue(name)
+        End Using
+    End Sub
+
     ''' <summary>Runs the action, closing each message box it shows; returns how many it closed.</summary>
     Friend Function ClosingMessageBoxes(action As Action) As Integer
         Dim Closed As Integer = 0
