@@ -72,8 +72,10 @@ Partial Public Class Form1
             ComboBox601.SelectedIndex = 4
         End If
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_GPUPowerDownEnabled", Nothing) Is Nothing Then
-            ' A missing entry is created as -99 rather than 0 or 1. The apply handler never writes
-            ' -99. It only replaces the value when the user enters 0 or 1.
+            ' A missing entry is created as -99 rather than 0 or 1, here and for
+            ' PP_EnableCFULPSPolicy. The apply handler never writes -99. It only replaces the value
+            ' when the user enters 0 or 1. A missing Disable switch is created as 0, not disabled,
+            ' as the driver takes it when absent.
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_GPUPowerDownEnabled", -99, RegistryValueKind.DWord)
         End If
         Dim PP_GPUPowerDownEnabled As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_GPUPowerDownEnabled", Nothing)
@@ -88,14 +90,14 @@ Partial Public Class Form1
         Dim PP_EnableCFULPSPolicyint As Long = PP_EnableCFULPSPolicy
         Me.TextBox605.Text = PP_EnableCFULPSPolicyint
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableFireGLCrossfire", Nothing) Is Nothing Then
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableFireGLCrossfire", -99, RegistryValueKind.DWord)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableFireGLCrossfire", 0, RegistryValueKind.DWord)
         End If
         Dim DisableFireGLCrossfire As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableFireGLCrossfire", Nothing)
         Dim DisableFireGLCrossfireempty As New ASCIIEncoding
         Dim DisableFireGLCrossfireint As Long = DisableFireGLCrossfire
         Me.TextBox606.Text = DisableFireGLCrossfireint
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableCrossFire", Nothing) Is Nothing Then
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableCrossFire", -99, RegistryValueKind.DWord)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableCrossFire", 0, RegistryValueKind.DWord)
         End If
         Dim DisableCrossFire As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableCrossFire", Nothing)
         Dim DisableCrossFirempty As New ASCIIEncoding
@@ -158,7 +160,7 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", EnableUMDValue4, RegistryValueKind.Binary)
         End If
         ' Only 0 and 1 are written for these DWord switches. Any other value, including the -99
-        ' given to missing entries, leaves the stored value as it is.
+        ' given to the two missing PP_ entries, leaves the stored value as it is.
         If Me.TextBox604.Text = "1" Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_GPUPowerDownEnabled", 1, RegistryValueKind.DWord)
         ElseIf Me.TextBox604.Text = "0" Then
@@ -214,27 +216,27 @@ Partial Public Class Form1
         TabPage6.Refresh()
     End Sub
     ''' <summary>
-    ''' This uses the same create-then-read pattern as TabPage6. Missing PCIe DWords get -99.
+    ''' This uses the same create-then-read pattern as TabPage6. Missing PCIe DWords get 0.
     ''' </summary>
     Private Sub TabPage7_(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage7.TextChanged
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEGen2Support", Nothing) Is Nothing Then
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEGen2Support", -99, RegistryValueKind.DWord)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEGen2Support", 0, RegistryValueKind.DWord)
         End If
         Dim DisablePCIE2Support As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEGen2Support", Nothing)
         Dim DisablePCIE2Supportempty As New ASCIIEncoding
         Dim DisablePCIE2Supportint As Long = DisablePCIE2Support
         Me.TextBox701.Text = DisablePCIE2Supportint
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEGen3Support", Nothing) Is Nothing Then
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEGen3Support", -99, RegistryValueKind.DWord)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEGen3Support", 0, RegistryValueKind.DWord)
         End If
         Dim DisablePCIE3Support As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEGen3Support", Nothing)
         Dim DisablePCIE3Supportempty As New ASCIIEncoding
         Dim DisablePCIE3Supportint As Long = DisablePCIE3Support
         Me.TextBox702.Text = DisablePCIE3Supportint
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceDX10Only", Nothing) Is Nothing Then
-            ' ForceDX10Only is created as a three-byte binary value, not a DWord like the PCIe
-            ' switches. It is shown as ASCII text, and this tab has no code that writes it back.
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceDX10Only", New Byte(2) {45, 57, 57}, RegistryValueKind.Binary)
+            ' ForceDX10Only is created as binary "0", the bytes Button701_Click writes for 0, not a
+            ' DWord like the PCIe switches. It is shown as ASCII text.
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceDX10Only", New Byte(1) {48, 0}, RegistryValueKind.Binary)
         End If
         Dim ForceDX10Only As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceDX10Only", Nothing)
         Dim ForceDX10Onlyen As New ASCIIEncoding

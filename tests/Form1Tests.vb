@@ -201,10 +201,12 @@ Public Class Form1Tests
         AssertStored(0, AdapterKey, "MTEnable")
         AssertStored("0", AdapterKey, "FastColorClear")
         AssertStored(-99, AdapterKey, "PP_GPUPowerDownEnabled")
+        AssertStored(0, AdapterKey, "DisableCrossFire")
+        AssertStored(0, AdapterKey, "DisablePCIEGen2Support")
         AssertStored("1", AdapterKey, "AnisotropyOptimise")
         AssertStored("0", AdapterKey, "HWUVD_DisableH264")
         AssertStored(New Byte() {&H31, 0, 0, 0}, UmdKey, "GI")
-        AssertStored(New Byte() {&H2D, &H39, &H39}, UmdKey, "ForceDX10Only")
+        AssertStored(New Byte() {&H30, 0}, UmdKey, "ForceDX10Only")
     End Sub
 
     <Fact>
