@@ -102,6 +102,7 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AAF_Mapping_SET", "0(Standard:2,Edge-detect:12) 2(Standard:2) 4(Standard:4,Edge-detect:12) 8(Standard:8,Edge-detect:24) 16(Standard:16)", RegistryValueKind.String)
 
         Else
+            keyExist1.Close()
             MsgBox("Found, AAF_Mapping_SET added")
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AAF_Mapping_SET", "0(Standard:2,Edge-detect:12) 2(Standard:2) 4(Standard:4,Edge-detect:12) 8(Standard:8,Edge-detect:24) 16(Standard:16)", RegistryValueKind.String)
 
@@ -113,6 +114,7 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AAF_Value_SET", "Standard:0,Edge-detect:3", RegistryValueKind.String)
 
         Else
+            keyExist2.Close()
             MsgBox("Found, AAF_Value_SET added")
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AAF_Value_SET", "Standard:0,Edge-detect:3", RegistryValueKind.String)
 
@@ -124,6 +126,7 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EQAAMapping_SET", "0(0:0,1:0) 2(0:2,1:2) 4(0:4,1:4) 8(0:8,1:8,2:16)", RegistryValueKind.String)
 
         Else
+            keyExist3.Close()
             MsgBox("Found, EQAAMapping_SET added")
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EQAAMapping_SET", "0(0:0,1:0) 2(0:2,1:2) 4(0:4,1:4) 8(0:8,1:8,2:16)", RegistryValueKind.String)
 
