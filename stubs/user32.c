@@ -2,7 +2,7 @@
    display device, not Windows: a small table of modes and the current one, so the Resolutions
    tab can list modes and change the resolution where there is no Windows display. */
 
-/* DEVMODE as Form1.8.vb declares it, with ANSI strings of 32 characters. */
+/* DEVMODE as Form1.Resolutions.vb declares it, with ANSI strings of 32 characters. */
 typedef struct {
     char dmDeviceName[32];
     short dmSpecVersion, dmDriverVersion, dmSize, dmDriverExtra;
