@@ -1,8 +1,3 @@
-Imports System.Net.WebClient
-Imports System.Runtime.CompilerServices
-Imports System.Security.Cryptography
-Imports System.Text
-Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

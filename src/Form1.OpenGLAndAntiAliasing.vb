@@ -1,10 +1,4 @@
 Imports Microsoft.Win32
-Imports System.Security.Permissions
-Imports System.Text
-Imports System.Runtime.InteropServices.Marshal
-Imports System
-Imports Microsoft.VisualBasic
-
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
