@@ -55,7 +55,6 @@ Partial Public Class Form1
         Dim DisablePCIEGen2Support2 = _
   Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", _
      "DisablePCIEGen2Support", Nothing)
-        Dim DisablePCIEGen2Support As New System.Text.ASCIIEncoding()
 
         ' CLng of Nothing gives 0, so a missing value shows as 0 instead of failing.
         Dim DisablePCIEGen2Support1 As Long = CLng(DisablePCIEGen2Support2)
@@ -65,7 +64,6 @@ Partial Public Class Form1
         Dim DisablePCIEGen3Support2 = _
   Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", _
      "DisablePCIEGen3Support", Nothing)
-        Dim DisablePCIEGen3Support As New System.Text.ASCIIEncoding()
 
         Dim DisablePCIEGen3Support1 As Long = CLng(DisablePCIEGen3Support2)
 
@@ -299,9 +297,7 @@ Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Contr
        "TextureOpt", Nothing)
         Dim TextureOpt As New System.Text.ASCIIEncoding()
 
-        ' Every ASCIIEncoding instance decodes the same way, so using TextureLod's instance here
-        ' gives the same text as TextureOpt's would.
-        Dim TextureOpt1 As String = TextureLod.GetString(TextureOpt2)
+        Dim TextureOpt1 As String = TextureOpt.GetString(TextureOpt2)
 
         TextBox8011.Text = TextureOpt1
 

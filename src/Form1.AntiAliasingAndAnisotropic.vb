@@ -227,7 +227,6 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", CStr(MyDwordValue), RegistryValueKind.String)
         End If
         Dim MyKeyValue1 As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", Nothing)
-        Dim MyASCIIEncoding As ASCIIEncoding = New ASCIIEncoding()
         Dim InStr1 As String = CType(MyKeyValue1, String)
         TextBox1002.Text = InStr1
 
@@ -236,7 +235,6 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", CStr(MyDwordValue), RegistryValueKind.String)
         End If
         Dim MyKeyValue2 As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", Nothing)
-        Dim MyASCIIEncoding1 As ASCIIEncoding = New ASCIIEncoding()
         Dim InStr2 As String = CType(MyKeyValue2, String)
         TextBox1003.Text = InStr2
 
@@ -301,12 +299,10 @@ Partial Public Class Form1
         TextBox1001.Text = InStr
 
         Dim MyKeyValue1 As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "AnisotropyOptimise", Nothing)
-        Dim MyASCIIEncoding As ASCIIEncoding = New ASCIIEncoding()
         Dim InStr1 As String = CType(MyKeyValue1, String)
         TextBox1002.Text = InStr1
 
         Dim MyKeyValue2 As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "TrilinearOptimise", Nothing)
-        Dim MyASCIIEncoding1 As ASCIIEncoding = New ASCIIEncoding()
         Dim InStr2 As String = CType(MyKeyValue2, String)
         TextBox1003.Text = InStr2
 

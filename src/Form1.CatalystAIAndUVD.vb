@@ -287,10 +287,6 @@ Partial Public Class Form1
         Dim result2 As String
         Dim result3 As String
 
-        Dim MyASCIIEncoding1 As ASCIIEncoding
-        Dim MyASCIIEncoding2 As ASCIIEncoding
-        Dim MyASCIIEncoding4 As ASCIIEncoding
-
         Dim value1 As Integer
         Dim value2 As Integer
         Dim value3 As Integer
@@ -307,7 +303,6 @@ Partial Public Class Form1
         ' A string value comes back as a String, so no byte decoding is needed, unlike the UMD
         ' values.
         HWUVD_DisableH264 = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableH264", Nothing)
-        MyASCIIEncoding2 = New ASCIIEncoding
         result2 = HWUVD_DisableH264
         TextBox1101.Text = result2
 
@@ -320,7 +315,6 @@ Partial Public Class Form1
         End If
 
         HWUVD_DisableVC1 = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableVC1", Nothing)
-        MyASCIIEncoding4 = New ASCIIEncoding
         result3 = HWUVD_DisableVC1
         TextBox1102.Text = result3
 
@@ -332,7 +326,6 @@ Partial Public Class Form1
         End If
 
         DisablePCIEx1LaneUVD = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", Nothing)
-        MyASCIIEncoding1 = New ASCIIEncoding
         result1 = DisablePCIEx1LaneUVD
         TextBox1103.Text = result1
 
@@ -349,10 +342,6 @@ Partial Public Class Form1
         Dim HWUVD_DisableVC1 As Object
         Dim HWUVD_DisableH264 As Object
         Dim DisablePCIEx1LaneUVD As Object
-
-        Dim MyASCIIEncoding1 As ASCIIEncoding
-        Dim MyASCIIEncoding2 As ASCIIEncoding
-        Dim MyASCIIEncoding4 As ASCIIEncoding
 
         Dim result1 As String
 
@@ -371,7 +360,6 @@ Partial Public Class Form1
         End If
 
         HWUVD_DisableH264 = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableH264", Nothing)
-        MyASCIIEncoding2 = New ASCIIEncoding
         result2 = HWUVD_DisableH264
         TextBox1101.Text = result2
 
@@ -379,14 +367,11 @@ Partial Public Class Form1
         ' TextBox1102 or TextBox1103 is overwritten with the stored value.
         HWUVD_DisableVC1 = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HWUVD_DisableVC1", Nothing)
 
-        MyASCIIEncoding4 = New ASCIIEncoding
-
         result3 = HWUVD_DisableVC1
 
         TextBox1102.Text = result3
 
         DisablePCIEx1LaneUVD = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEx1LaneUVD", Nothing)
-        MyASCIIEncoding1 = New ASCIIEncoding
         result1 = DisablePCIEx1LaneUVD
         TextBox1103.Text = result1
 

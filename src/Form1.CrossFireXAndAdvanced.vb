@@ -19,7 +19,6 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "EnableUlps", 0, RegistryValueKind.DWord)
         End If
         Dim EnableUlpsValue As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "EnableUlps", Nothing)
-        Dim EnableUlpsValueen As New ASCIIEncoding
         ' Assigning the Object to Long converts the stored DWord. If the read still returns
         ' Nothing, the conversion gives 0.
         Dim EnableUlpsValueint As Long = EnableUlpsValue
@@ -30,7 +29,6 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", 30000, RegistryValueKind.DWord)
         End If
         Dim PP_ULPSDelayIntervalInMilliSecondsValue As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", Nothing)
-        Dim PP_ULPSDelayIntervalInMilliSecondsValueen As New ASCIIEncoding
         Dim PP_ULPSDelayIntervalInMilliSecondsValueint As Long = PP_ULPSDelayIntervalInMilliSecondsValue
         Me.TextBox602.Text = PP_ULPSDelayIntervalInMilliSecondsValueint
         ' The five names are appended on every call, so each reload adds them again. Selection is
@@ -79,28 +77,24 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_GPUPowerDownEnabled", -99, RegistryValueKind.DWord)
         End If
         Dim PP_GPUPowerDownEnabled As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_GPUPowerDownEnabled", Nothing)
-        Dim PP_GPUPowerDownEnabledVen As New ASCIIEncoding
         Dim PP_GPUPowerDownEnabledint As Long = PP_GPUPowerDownEnabled
         Me.TextBox604.Text = PP_GPUPowerDownEnabledint
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_EnableCFULPSPolicy", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_EnableCFULPSPolicy", -99, RegistryValueKind.DWord)
         End If
         Dim PP_EnableCFULPSPolicy As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_EnableCFULPSPolicy", Nothing)
-        Dim PP_EnableCFULPSPolicyVen As New ASCIIEncoding
         Dim PP_EnableCFULPSPolicyint As Long = PP_EnableCFULPSPolicy
         Me.TextBox605.Text = PP_EnableCFULPSPolicyint
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableFireGLCrossfire", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableFireGLCrossfire", 0, RegistryValueKind.DWord)
         End If
         Dim DisableFireGLCrossfire As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableFireGLCrossfire", Nothing)
-        Dim DisableFireGLCrossfireempty As New ASCIIEncoding
         Dim DisableFireGLCrossfireint As Long = DisableFireGLCrossfire
         Me.TextBox606.Text = DisableFireGLCrossfireint
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableCrossFire", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableCrossFire", 0, RegistryValueKind.DWord)
         End If
         Dim DisableCrossFire As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableCrossFire", Nothing)
-        Dim DisableCrossFirempty As New ASCIIEncoding
         Dim DisableCrossFireint As Long = DisableCrossFire
         Me.TextBox607.Text = DisableCrossFireint
         Me.Refresh()
@@ -185,11 +179,9 @@ Partial Public Class Form1
         ' text matched no accepted value reverts to the registry value instead of keeping the
         ' rejected text.
         Dim EnableUlps As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "EnableUlps", Nothing)
-        Dim EnableUlpsValueen As New ASCIIEncoding
         Dim EnableUlpsValueint As Long = EnableUlps
         Me.TextBox601.Text = EnableUlpsValueint
         Dim PP_ULPSDelayIntervalInMilliSeconds As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", Nothing)
-        Dim PP_ULPSDelayIntervalInMilliSecondsValueen As New ASCIIEncoding
         Dim PP_ULPSDelayIntervalInMilliSecondsValueint As Long = PP_ULPSDelayIntervalInMilliSeconds
         Me.TextBox602.Text = PP_ULPSDelayIntervalInMilliSecondsValueint
         Dim EnableUMDValue As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", New Byte() {})
@@ -197,19 +189,15 @@ Partial Public Class Form1
         Dim EnableUMDValuestring As String = EnableUMDValueen.GetString(EnableUMDValue)
         Me.TextBox603.Text = EnableUMDValuestring
         Dim PP_GPUPowerDownEnabled As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_GPUPowerDownEnabled", Nothing)
-        Dim PP_GPUPowerDownEnabledVen As New ASCIIEncoding
         Dim PP_GPUPowerDownEnabledint As Long = PP_GPUPowerDownEnabled
         Me.TextBox604.Text = PP_GPUPowerDownEnabledint
         Dim PP_EnableCFULPSPolicy As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_EnableCFULPSPolicy", Nothing)
-        Dim PP_EnableCFULPSPolicyVen As New ASCIIEncoding
         Dim PP_EnableCFULPSPolicyint As Long = PP_EnableCFULPSPolicy
         Me.TextBox605.Text = PP_EnableCFULPSPolicyint
         Dim DisableFireGLCrossfire As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableFireGLCrossfire", Nothing)
-        Dim DisableFireGLCrossfireempty As New ASCIIEncoding
         Dim DisableFireGLCrossfireint As Long = DisableFireGLCrossfire
         Me.TextBox606.Text = DisableFireGLCrossfireint
         Dim DisableCrossFire As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableCrossFire", Nothing)
-        Dim DisableCrossFirempty As New ASCIIEncoding
         Dim DisableCrossFireint As Long = DisableCrossFire
         Me.TextBox607.Text = DisableCrossFireint
         Me.Refresh()
@@ -223,14 +211,12 @@ Partial Public Class Form1
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEGen2Support", 0, RegistryValueKind.DWord)
         End If
         Dim DisablePCIE2Support As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEGen2Support", Nothing)
-        Dim DisablePCIE2Supportempty As New ASCIIEncoding
         Dim DisablePCIE2Supportint As Long = DisablePCIE2Support
         Me.TextBox701.Text = DisablePCIE2Supportint
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEGen3Support", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEGen3Support", 0, RegistryValueKind.DWord)
         End If
         Dim DisablePCIE3Support As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisablePCIEGen3Support", Nothing)
-        Dim DisablePCIE3Supportempty As New ASCIIEncoding
         Dim DisablePCIE3Supportint As Long = DisablePCIE3Support
         Me.TextBox702.Text = DisablePCIE3Supportint
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceDX10Only", Nothing) Is Nothing Then

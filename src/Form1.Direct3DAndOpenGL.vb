@@ -153,7 +153,6 @@ Partial Public Class Form1
 
         Dim testKey1 As Object
         testKey1 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGL_ThreadControl", Nothing)
-        Dim decoder1 As New System.Text.ASCIIEncoding
         ' If the default write failed and the read still gives Nothing, CType yields 0, so a
         ' missing value displays as 0. A DWORD comes back as Integer and widens to Long. A string
         ' value is parsed as a number, and non-numeric text throws.
@@ -171,7 +170,6 @@ Partial Public Class Form1
         ' 2 to 7 that follow fill TextBox403 to TextBox408 in order.
         Dim testKey10 As Object
         testKey10 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableOGL10BitPixelFormats", Nothing)
-        Dim decoder10 As New System.Text.ASCIIEncoding
         Dim type10 As Long = CType(testKey10, Long)
         Me.TextBox402.Text = type10
 
@@ -182,7 +180,6 @@ Partial Public Class Form1
 
         Dim testKey2 As Object
         testKey2 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", Nothing)
-        Dim decoder2 As New System.Text.ASCIIEncoding
         Dim type2 As Long = CType(testKey2, Long)
         Me.TextBox403.Text = type2
 
@@ -193,7 +190,6 @@ Partial Public Class Form1
 
         Dim testKey3 As Object
         testKey3 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLEnableTextureCompression", Nothing)
-        Dim decoder3 As New System.Text.ASCIIEncoding
         Dim type3 As Long = CType(testKey3, Long)
         Me.TextBox404.Text = type3
 
@@ -204,7 +200,6 @@ Partial Public Class Form1
 
         Dim testKey4 As Object
         testKey4 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLFastTrilinear", Nothing)
-        Dim decoder4 As New System.Text.ASCIIEncoding
         Dim type4 As Long = CType(testKey4, Long)
         Me.TextBox405.Text = type4
 
@@ -215,7 +210,6 @@ Partial Public Class Form1
 
         Dim testKey5 As Object
         testKey5 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLForceTextureCompressionRGB", Nothing)
-        Dim decoder5 As New System.Text.ASCIIEncoding
         Dim type5 As Long = CType(testKey5, Long)
         Me.TextBox406.Text = type5
 
@@ -226,7 +220,6 @@ Partial Public Class Form1
 
         Dim testKey6 As Object
         testKey6 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLForceTextureCompressionRGBA", Nothing)
-        Dim decoder6 As New System.Text.ASCIIEncoding
         Dim type6 As Long = CType(testKey6, Long)
         Me.TextBox407.Text = type6
 
@@ -238,7 +231,6 @@ Partial Public Class Form1
 
         Dim testKey7 As Object
         testKey7 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "GLUse32BitTextures", Nothing)
-        Dim decoder7 As New System.Text.ASCIIEncoding
         Dim type7 As Long = CType(testKey7, Long)
         Me.TextBox408.Text = type7
         ' Repaints the form and the tab so the new box texts show immediately.
