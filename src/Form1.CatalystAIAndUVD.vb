@@ -53,87 +53,87 @@ Partial Public Class Form1
             ' For example, 0 becomes {&H30, &H0}. The key is adapter instance 0000 under the
             ' Display adapter class GUID. Writing under HKEY_LOCAL_MACHINE needs an elevated
             ' process, or SetValue throws.
-            Dim s1xsd As Byte() = {&H30, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "CatalystAI", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H30, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "CatalystAI", MyBinaryValue, RegistryValueKind.Binary)
 
 
         ElseIf TextBox801.Text = "1" Then
 
-            Dim s1xsd As Byte() = {&H31, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "CatalystAI", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H31, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "CatalystAI", MyBinaryValue, RegistryValueKind.Binary)
 
         ElseIf TextBox801.Text = "2" Then
 
-            Dim s1xsd As Byte() = {&H32, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "CatalystAI", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H32, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "CatalystAI", MyBinaryValue, RegistryValueKind.Binary)
 
         End If
 
         ' CatalystAI, SurfaceFormatReplacements, TFQ and HighQualityAF use one digit plus one zero
         ' byte. Keep each name's byte length when adding values.
         If TextBox802.Text = "0" Then
-            Dim s1xsd As Byte() = {&H30, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "SurfaceFormatReplacements", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H30, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "SurfaceFormatReplacements", MyBinaryValue, RegistryValueKind.Binary)
 
         ElseIf TextBox802.Text = "1" Then
-            Dim s1xsd As Byte() = {&H31, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "SurfaceFormatReplacements", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H31, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "SurfaceFormatReplacements", MyBinaryValue, RegistryValueKind.Binary)
 
         End If
 
         If TextBox803.Text = "2" Then
-            Dim s1xsd As Byte() = {&H32, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H32, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", MyBinaryValue, RegistryValueKind.Binary)
         ElseIf TextBox803.Text = "1" Then
-            Dim s1xsd As Byte() = {&H31, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H31, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", MyBinaryValue, RegistryValueKind.Binary)
 
         ElseIf TextBox803.Text = "0" Then
-            Dim s1xsd As Byte() = {&H30, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H30, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TFQ", MyBinaryValue, RegistryValueKind.Binary)
 
         End If
 
         ' EnableTripleBuffering, ExportCompressedTex, ForceZBufferDepth, GI, TextureLod and
         ' TextureOpt end in three zero bytes instead of one.
         If TextBox804.Text = "1" Then
-            Dim s1xsd As Byte() = {&H31, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EnableTripleBuffering", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H31, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EnableTripleBuffering", MyBinaryValue, RegistryValueKind.Binary)
 
 
         ElseIf TextBox804.Text = "0" Then
 
-            Dim s1xsd As Byte() = {&H30, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EnableTripleBuffering", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H30, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EnableTripleBuffering", MyBinaryValue, RegistryValueKind.Binary)
         End If
 
         If TextBox805.Text = "1" Then
-            Dim s1xsd As Byte() = {&H31, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ExportCompressedTex", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H31, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ExportCompressedTex", MyBinaryValue, RegistryValueKind.Binary)
 
         ElseIf TextBox805.Text = "0" Then
 
-            Dim s1xsd As Byte() = {&H30, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ExportCompressedTex", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H30, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ExportCompressedTex", MyBinaryValue, RegistryValueKind.Binary)
 
         End If
 
         ' Only 0, 16, 24 and 32 are accepted. Any other depth writes nothing.
         If TextBox806.Text = "0" Then
-            Dim s1xsd As Byte() = {&H30, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H30, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", MyBinaryValue, RegistryValueKind.Binary)
 
         ElseIf TextBox806.Text = "16" Then
             ' 16 is the two ASCII digits &H31 &H36 followed by three zero bytes. 24 and 32 are
             ' built the same way.
-            Dim s1xsd As Byte() = {&H31, &H36, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H31, &H36, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", MyBinaryValue, RegistryValueKind.Binary)
         ElseIf TextBox806.Text = "24" Then
-            Dim s1xsd As Byte() = {&H32, &H34, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H32, &H34, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", MyBinaryValue, RegistryValueKind.Binary)
         ElseIf TextBox806.Text = "32" Then
-            Dim s1xsd As Byte() = {&H33, &H32, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H33, &H32, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth", MyBinaryValue, RegistryValueKind.Binary)
         End If
 
         ' The combo writes ForceZBufferDepth_SET. TextBox807 never feeds a write and only shows
@@ -142,67 +142,67 @@ Partial Public Class Form1
             ComboBox801.SelectedIndex = 0
             ' The list is stored as ASCII text with spaces (&H20) between depths and a single
             ' closing zero byte. "0 16 24" takes 8 bytes and "0 16 24 32" takes 11.
-            Dim s1xsd As Byte() = {&H30, &H20, &H31, &H36, &H20, &H32, &H34, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth_SET", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H30, &H20, &H31, &H36, &H20, &H32, &H34, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth_SET", MyBinaryValue, RegistryValueKind.Binary)
 
         ElseIf ComboBox801.SelectedItem = "0 16 24 32" Then
             ComboBox801.SelectedIndex = 1
-            Dim s1xsd As Byte() = {&H30, &H20, &H31, &H36, &H20, &H32, &H34, &H20, &H33, &H32, &H0}
+            Dim MyBinaryValue As Byte() = {&H30, &H20, &H31, &H36, &H20, &H32, &H34, &H20, &H33, &H32, &H0}
 
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth_SET", s1xsd, RegistryValueKind.Binary)
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ForceZBufferDepth_SET", MyBinaryValue, RegistryValueKind.Binary)
 
         End If
 
         If TextBox808.Text = "0" Then
-            Dim s1xsd As Byte() = {&H30, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "GI", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H30, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "GI", MyBinaryValue, RegistryValueKind.Binary)
 
         ElseIf TextBox808.Text = "1" Then
 
-            Dim s1xsd As Byte() = {&H31, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "GI", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H31, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "GI", MyBinaryValue, RegistryValueKind.Binary)
         End If
 
         If TextBox809.Text = "1" Then
-            Dim s1xsd As Byte() = {&H31, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "HighQualityAF", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H31, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "HighQualityAF", MyBinaryValue, RegistryValueKind.Binary)
 
         ElseIf TextBox809.Text = "0" Then
 
-            Dim s1xsd As Byte() = {&H30, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "HighQualityAF", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H30, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "HighQualityAF", MyBinaryValue, RegistryValueKind.Binary)
 
         End If
 
 
         If TextBox8010.Text = "3" Then
-            Dim s1xsd As Byte() = {&H33, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H33, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", MyBinaryValue, RegistryValueKind.Binary)
 
         ElseIf TextBox8010.Text = "2" Then
 
-            Dim s1xsd As Byte() = {&H32, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H32, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", MyBinaryValue, RegistryValueKind.Binary)
         ElseIf TextBox8010.Text = "1" Then
 
-            Dim s1xsd As Byte() = {&H31, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H31, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", MyBinaryValue, RegistryValueKind.Binary)
         ElseIf TextBox8010.Text = "0" Then
 
-            Dim s1xsd As Byte() = {&H30, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H30, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureLod", MyBinaryValue, RegistryValueKind.Binary)
 
         End If
 
 
         If TextBox8011.Text = "1" Then
-            Dim s1xsd As Byte() = {&H31, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureOpt", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H31, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureOpt", MyBinaryValue, RegistryValueKind.Binary)
 
         ElseIf TextBox8011.Text = "0" Then
 
-            Dim s1xsd As Byte() = {&H30, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureOpt", s1xsd, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = {&H30, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "TextureOpt", MyBinaryValue, RegistryValueKind.Binary)
 
         End If
 
