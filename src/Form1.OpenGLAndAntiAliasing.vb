@@ -139,10 +139,10 @@ Partial Public Class Form1
 
         ' The read assumes the value is binary, because ASCII decoding needs a byte array. A
         ' string or DWORD stored under AntiAlias would fail to decode here.
-        Dim k = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AntiAlias", Nothing)
+        Dim AntiAlias = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AntiAlias", Nothing)
         Dim StrEncode As New System.Text.ASCIIEncoding
         Dim valOne As String
-        valOne = StrEncode.GetString(k)
+        valOne = StrEncode.GetString(AntiAlias)
         TextBox501.Text = valOne
         ' AntiAlias 1 selects index 0 and 2 selects index 1. Any other value leaves the selection
         ' unchanged. Setting SelectedIndex after SelectedItem decides the final selection.
@@ -175,21 +175,21 @@ Partial Public Class Form1
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASTT", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASTT", New Byte() {48, 0}, RegistryValueKind.Binary)
         End If
-        Dim l As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASD", Nothing)
+        Dim ASD As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASD", Nothing)
         Dim StrEncode1 As New System.Text.UnicodeEncoding
         Dim valOne1 As String
-        valOne1 = StrEncode1.GetString(l)
+        valOne1 = StrEncode1.GetString(ASD)
         ' ASD is only shown in this box. It plays no part in choosing the ComboBox502 entry.
         TextBox502.Text = valOne1
-        Dim m As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASE", Nothing)
+        Dim ASE As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASE", Nothing)
         Dim StrEncode2 As New System.Text.ASCIIEncoding
         Dim valOne2 As String
-        valOne2 = StrEncode2.GetString(m)
+        valOne2 = StrEncode2.GetString(ASE)
         TextBox503.Text = valOne2
-        Dim n As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASTT", Nothing)
+        Dim ASTT As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "ASTT", Nothing)
         Dim StrEncode3 As New System.Text.ASCIIEncoding
         Dim valOne3 As String
-        valOne3 = StrEncode3.GetString(n)
+        valOne3 = StrEncode3.GetString(ASTT)
         TextBox504.Text = valOne3
         ' The (ASE, ASTT) pair picks the mode: (0,0) gives index 0, (0,1) gives index 1 and (1,1)
         ' gives index 2. The pair (1,0) matches none of these and selects nothing. VB's And
@@ -219,10 +219,10 @@ Partial Public Class Form1
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AAF", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AAF", New Byte() {48, 0}, RegistryValueKind.Binary)
         End If
-        Dim j As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AAF", Nothing)
+        Dim AAF As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AAF", Nothing)
         Dim StrEncode4 As New System.Text.ASCIIEncoding
         Dim valOne4 As String
-        valOne4 = StrEncode4.GetString(j)
+        valOne4 = StrEncode4.GetString(AAF)
         TextBox505.Text = valOne4
         ' These two cases follow AAF_Value_SET ("Standard:0,Edge-detect:3"): AAF 0 selects
         ' Standard and 3 selects Edge-detect. Any other value selects nothing.
@@ -250,10 +250,10 @@ Partial Public Class Form1
         End If
 
 
-        Dim k1 As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AntiAliasSamples", Nothing)
+        Dim AntiAliasSamples As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "AntiAliasSamples", Nothing)
         Dim StrEncode5 As New System.Text.UnicodeEncoding
         Dim valOne5 As String
-        valOne5 = StrEncode5.GetString(k1)
+        valOne5 = StrEncode5.GetString(AntiAliasSamples)
         TextBox506.Text = valOne5
         ' AntiAliasSamples values 0, 2, 4, 8 and 16 select indexes 0 through 4, the same counts
         ' that key AAF_Mapping_SET. Any other count leaves the selection unchanged.
@@ -293,20 +293,20 @@ Partial Public Class Form1
         End If
 
 
-        Dim k4 As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EQAA", Nothing)
+        Dim EQAA As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "EQAA", Nothing)
         Dim StrEncode7 As New System.Text.ASCIIEncoding
         Dim valOne7 As String
-        valOne7 = StrEncode7.GetString(k4)
+        valOne7 = StrEncode7.GetString(EQAA)
         TextBox507.Text = valOne7
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MLF", Nothing) Is Nothing Then
             Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MLF", New Byte() {48, 0}, RegistryValueKind.Binary)
         End If
 
 
-        Dim k5 As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MLF", Nothing)
+        Dim MLF As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MLF", Nothing)
         Dim StrEncode8 As New System.Text.ASCIIEncoding
         Dim valOne8 As String
-        valOne8 = StrEncode8.GetString(k5)
+        valOne8 = StrEncode8.GetString(MLF)
         TextBox508.Text = valOne8
         Refresh()
         TabPage5.Refresh()
