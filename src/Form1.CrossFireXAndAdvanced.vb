@@ -40,15 +40,15 @@ Partial Public Class Form1
                                             "Super AA"
                                            })
         If My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", Nothing) Is Nothing Then
-            Dim EnableUMDValueY As Byte() = New Byte() {&H30, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", EnableUMDValueY, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = New Byte() {&H30, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", MyBinaryValue, RegistryValueKind.Binary)
         End If
-        Dim EnableUMDValue As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", Nothing)
-        Dim EnableUMDValueen As New ASCIIEncoding
+        Dim MVPUMode As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", Nothing)
+        Dim MVPUModeen As New ASCIIEncoding
         ' ASCII decoding gives one character per stored byte, zero bytes included. The text is
         ' therefore as long as the stored array.
-        Dim EnableUMDValuestring As String = EnableUMDValueen.GetString(EnableUMDValue)
-        Me.TextBox603.Text = EnableUMDValuestring
+        Dim MVPUModestring As String = MVPUModeen.GetString(MVPUMode)
+        Me.TextBox603.Text = MVPUModestring
         If Me.TextBox603.Text = 0 Then
             Me.ComboBox601.SelectedItem = "Off"
             ComboBox601.SelectedIndex = 0
@@ -134,24 +134,24 @@ Partial Public Class Form1
             ' The first byte rises by one per combo entry, in the same order as the items, and
             ' three zero bytes follow. The loader reads this value back through ASCII decoding
             ' into TextBox603.
-            Dim EnableUMDValueY As Byte() = New Byte() {&H30, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", EnableUMDValueY, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = New Byte() {&H30, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", MyBinaryValue, RegistryValueKind.Binary)
         ElseIf ComboBox601.SelectedItem = "AFR" Then
             ComboBox601.SelectedIndex = 1
-            Dim EnableUMDValue1 As Byte() = New Byte() {&H31, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", EnableUMDValue1, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = New Byte() {&H31, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", MyBinaryValue, RegistryValueKind.Binary)
         ElseIf ComboBox601.SelectedItem = "Scissors" Then
             ComboBox601.SelectedIndex = 2
-            Dim EnableUMDValue2 As Byte() = New Byte() {&H32, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", EnableUMDValue2, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = New Byte() {&H32, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", MyBinaryValue, RegistryValueKind.Binary)
         ElseIf ComboBox601.SelectedItem = "Checker board" Then
             ComboBox601.SelectedIndex = 3
-            Dim EnableUMDValue3 As Byte() = New Byte() {&H33, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", EnableUMDValue3, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = New Byte() {&H33, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", MyBinaryValue, RegistryValueKind.Binary)
         ElseIf ComboBox601.SelectedItem = "Super AA" Then
             ComboBox601.SelectedIndex = 4
-            Dim EnableUMDValue4 As Byte() = New Byte() {&H34, &H0, &H0, &H0}
-            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", EnableUMDValue4, RegistryValueKind.Binary)
+            Dim MyBinaryValue As Byte() = New Byte() {&H34, &H0, &H0, &H0}
+            Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", MyBinaryValue, RegistryValueKind.Binary)
         End If
         ' Only 0 and 1 are written for these DWord switches. Any other value, including the -99
         ' given to the two missing PP_ entries, leaves the stored value as it is.
@@ -184,10 +184,10 @@ Partial Public Class Form1
         Dim PP_ULPSDelayIntervalInMilliSeconds As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_ULPSDelayIntervalInMilliSeconds", Nothing)
         Dim PP_ULPSDelayIntervalInMilliSecondsValueint As Long = PP_ULPSDelayIntervalInMilliSeconds
         Me.TextBox602.Text = PP_ULPSDelayIntervalInMilliSecondsValueint
-        Dim EnableUMDValue As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", New Byte() {})
-        Dim EnableUMDValueen As New ASCIIEncoding
-        Dim EnableUMDValuestring As String = EnableUMDValueen.GetString(EnableUMDValue)
-        Me.TextBox603.Text = EnableUMDValuestring
+        Dim MVPUMode As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000\UMD", "MVPUMode", New Byte() {})
+        Dim MVPUModeen As New ASCIIEncoding
+        Dim MVPUModestring As String = MVPUModeen.GetString(MVPUMode)
+        Me.TextBox603.Text = MVPUModestring
         Dim PP_GPUPowerDownEnabled As Object = Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "PP_GPUPowerDownEnabled", Nothing)
         Dim PP_GPUPowerDownEnabledint As Long = PP_GPUPowerDownEnabled
         Me.TextBox604.Text = PP_GPUPowerDownEnabledint
