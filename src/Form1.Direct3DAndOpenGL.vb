@@ -151,12 +151,12 @@ Partial Public Class Form1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGL_ThreadControl", 1, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
-        Dim testKey1 As Object
-        testKey1 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGL_ThreadControl", Nothing)
+        Dim OGL_ThreadControl As Object
+        OGL_ThreadControl = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGL_ThreadControl", Nothing)
         ' If the default write failed and the read still gives Nothing, CType yields 0, so a
         ' missing value displays as 0. A DWORD comes back as Integer and widens to Long. A string
         ' value is parsed as a number, and non-numeric text throws.
-        Dim type1 As Long = CType(testKey1, Long)
+        Dim type1 As Long = CType(OGL_ThreadControl, Long)
         Me.TextBox401.Text = type1
 
 
@@ -168,9 +168,9 @@ Partial Public Class Form1
 
         ' The suffix 10 here belongs to DisableOGL10BitPixelFormats and fills TextBox402. Suffixes
         ' 2 to 7 that follow fill TextBox403 to TextBox408 in order.
-        Dim testKey10 As Object
-        testKey10 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableOGL10BitPixelFormats", Nothing)
-        Dim type10 As Long = CType(testKey10, Long)
+        Dim DisableOGL10BitPixelFormats As Object
+        DisableOGL10BitPixelFormats = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "DisableOGL10BitPixelFormats", Nothing)
+        Dim type10 As Long = CType(DisableOGL10BitPixelFormats, Long)
         Me.TextBox402.Text = type10
 
 
@@ -178,9 +178,9 @@ Partial Public Class Form1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
-        Dim testKey2 As Object
-        testKey2 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", Nothing)
-        Dim type2 As Long = CType(testKey2, Long)
+        Dim OGLConvertTextures32To16 As Object
+        OGLConvertTextures32To16 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLConvertTextures32To16", Nothing)
+        Dim type2 As Long = CType(OGLConvertTextures32To16, Long)
         Me.TextBox403.Text = type2
 
 
@@ -188,9 +188,9 @@ Partial Public Class Form1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLEnableTextureCompression", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
-        Dim testKey3 As Object
-        testKey3 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLEnableTextureCompression", Nothing)
-        Dim type3 As Long = CType(testKey3, Long)
+        Dim OGLEnableTextureCompression As Object
+        OGLEnableTextureCompression = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLEnableTextureCompression", Nothing)
+        Dim type3 As Long = CType(OGLEnableTextureCompression, Long)
         Me.TextBox404.Text = type3
 
 
@@ -198,9 +198,9 @@ Partial Public Class Form1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLFastTrilinear", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
-        Dim testKey4 As Object
-        testKey4 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLFastTrilinear", Nothing)
-        Dim type4 As Long = CType(testKey4, Long)
+        Dim OGLFastTrilinear As Object
+        OGLFastTrilinear = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLFastTrilinear", Nothing)
+        Dim type4 As Long = CType(OGLFastTrilinear, Long)
         Me.TextBox405.Text = type4
 
 
@@ -208,9 +208,9 @@ Partial Public Class Form1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLForceTextureCompressionRGB", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
-        Dim testKey5 As Object
-        testKey5 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLForceTextureCompressionRGB", Nothing)
-        Dim type5 As Long = CType(testKey5, Long)
+        Dim OGLForceTextureCompressionRGB As Object
+        OGLForceTextureCompressionRGB = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLForceTextureCompressionRGB", Nothing)
+        Dim type5 As Long = CType(OGLForceTextureCompressionRGB, Long)
         Me.TextBox406.Text = type5
 
 
@@ -218,9 +218,9 @@ Partial Public Class Form1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLForceTextureCompressionRGBA", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
-        Dim testKey6 As Object
-        testKey6 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLForceTextureCompressionRGBA", Nothing)
-        Dim type6 As Long = CType(testKey6, Long)
+        Dim OGLForceTextureCompressionRGBA As Object
+        OGLForceTextureCompressionRGBA = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "OGLForceTextureCompressionRGBA", Nothing)
+        Dim type6 As Long = CType(OGLForceTextureCompressionRGBA, Long)
         Me.TextBox407.Text = type6
 
         ' This name has no OGL prefix, unlike the others. The registry reads it exactly as
@@ -229,9 +229,9 @@ Partial Public Class Form1
             My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "GLUse32BitTextures", 0, Microsoft.Win32.RegistryValueKind.DWord)
         End If
 
-        Dim testKey7 As Object
-        testKey7 = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "GLUse32BitTextures", Nothing)
-        Dim type7 As Long = CType(testKey7, Long)
+        Dim GLUse32BitTextures As Object
+        GLUse32BitTextures = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "GLUse32BitTextures", Nothing)
+        Dim type7 As Long = CType(GLUse32BitTextures, Long)
         Me.TextBox408.Text = type7
         ' Repaints the form and the tab so the new box texts show immediately.
         Me.Refresh()
