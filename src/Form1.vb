@@ -10,15 +10,14 @@ Partial Class Form1
     Private Sub TabPage1_(sender As System.Object, e As System.EventArgs) Handles TabPage1.TextChanged, Timer1.Tick
         ' Dividing by 1048576 with / gives a Double, and "##0" rounds it to whole megabytes with
         ' no group separator, so 8589934592 bytes shows as 8192 MB and anything under half a
-        ' megabyte as 0 MB. The parse back uses the same current culture as the format, so the
-        ' digits survive the round trip.
-        TextBox101.Text = Double.Parse((My.Computer.Info.TotalPhysicalMemory / (1024 * 1024)).ToString("##0")) & " MB"
+        ' megabyte as 0 MB.
+        TextBox101.Text = (My.Computer.Info.TotalPhysicalMemory / (1024 * 1024)).ToString("##0") & " MB"
         ' Free memory moves between ticks, so this figure is only current as of the last tick.
-        TextBox102.Text = Double.Parse((My.Computer.Info.AvailablePhysicalMemory / (1024 * 1024)).ToString("##0")) & " MB"
+        TextBox102.Text = (My.Computer.Info.AvailablePhysicalMemory / (1024 * 1024)).ToString("##0") & " MB"
         ' Virtual memory here is this process's address space, so it can read very differently
         ' from physical memory depending on whether the process runs as 32 or 64 bit.
-        TextBox103.Text = Double.Parse((My.Computer.Info.TotalVirtualMemory / (1024 * 1024)).ToString("##0")) & " MB"
-        TextBox104.Text = Double.Parse((My.Computer.Info.AvailableVirtualMemory / (1024 * 1024)).ToString("##0")) & " MB"
+        TextBox103.Text = (My.Computer.Info.TotalVirtualMemory / (1024 * 1024)).ToString("##0") & " MB"
+        TextBox104.Text = (My.Computer.Info.AvailableVirtualMemory / (1024 * 1024)).ToString("##0") & " MB"
         TextBox105.Text = My.Computer.Name
         TextBox106.Text = My.Computer.Screen.DeviceName
         ' Bounds covers the whole primary screen including the taskbar, so a 1920 by 1080 display
@@ -50,7 +49,7 @@ Partial Class Form1
         Dim DacType As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.DacType", Nothing)
         If DacType IsNot Nothing Then TextBox209.Text = System.Text.Encoding.Unicode.GetString(DacType)
         Dim MemorySize As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "HardwareInformation.MemorySize", Nothing)
-        If MemorySize IsNot Nothing Then TextBox2010.Text = Double.Parse((BitConverter.ToUInt32(MemorySize, 0) / (1024 * 1024)).ToString("##0")) & " MB"
+        If MemorySize IsNot Nothing Then TextBox2010.Text = (BitConverter.ToUInt32(MemorySize, 0) / (1024 * 1024)).ToString("##0") & " MB"
         TextBox2011.Text = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\ControlSet001\Control\Class\{4D36E968-E325-11CE-BFC1-08002BE10318}\0000", "MatchingDeviceId", Nothing)
         Me.Refresh()
         TabPage2.Refresh()
